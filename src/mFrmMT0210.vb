@@ -5,6 +5,323 @@ Partial Public Class mFrmMT0210
 
 #Region " Windows フォーム デザイナで生成されたコード "
 
+  Public Sub New()
+    MyBase.New()
+
+    'この呼び出しは Windows フォーム デザイナで必要です。
+    InitializeComponent()
+
+  End Sub
+
+  Private Const C_担当 As Integer = 11
+  Private Const C_顧客 As Integer = 12
+  Private Const C_レジ番号 As Integer = 15
+  Private Const C_振替区分 As Integer = 19
+  Private Const C_年月 As Integer = 24
+  Private Const C_伝票日付 As Integer = 25
+  Private Const C_入荷日付 As Integer = 26
+  Private Const C_発注日付 As Integer = 27
+  Private Const C_ダミー1 As Integer = 28
+  Private Const C_ダミー3 As Integer = 30
+  Private Const C_発注_T As Integer = 33
+  Private Const C_Left_F As Integer = 570
+  Private Const C_CalendarX_From As Integer = 577
+  Private Const C_CalendarWidth As Integer = 136
+  Private Const C_CalendarHeight As Integer = 145
+  Private Const C_Left_A As Integer = 152
+  Private Const C_ComboBoxWidth As Integer = 200
+  Private Const C_Left_E As Integer = 335
+  Private Const C_Left_B As Integer = 355
+  Private Const C_ComboBoxX_From As Integer = 373
+  Private Const C_Left_C As Integer = 387
+
+  Friend WithEvents lbl時間 As System.Windows.Forms.Label
+  Friend WithEvents lbl店舗 As System.Windows.Forms.Label
+  Friend WithEvents lbl大分類 As System.Windows.Forms.Label
+  Friend WithEvents lbl分類 As System.Windows.Forms.Label
+  Friend WithEvents CntFP As cntFkeyPanel.cntFkeyPanel
+  Friend WithEvents lblMemo1 As System.Windows.Forms.Label
+  Friend WithEvents CntHP As cntHaedPanel.cntHeadPanel
+  Friend WithEvents lbl処理区分 As System.Windows.Forms.Label
+  Friend WithEvents txt分類From As NnsTextBox.NnsTextBox
+  Friend WithEvents txt大分類From As NnsTextBox.NnsTextBox
+  Friend WithEvents txt店舗From As NnsTextBox.NnsTextBox
+  Friend WithEvents txt時間From As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl部門 As System.Windows.Forms.Label
+  Friend WithEvents txt部門From As NnsTextBox.NnsTextBox
+  Friend WithEvents txt日付From As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl日付 As System.Windows.Forms.Label
+  Friend WithEvents lbl仕入 As System.Windows.Forms.Label
+  Friend WithEvents lblメーカー As System.Windows.Forms.Label
+  Friend WithEvents lblクラス As System.Windows.Forms.Label
+  Friend WithEvents lbl商品 As System.Windows.Forms.Label
+  Friend WithEvents lbl担当 As System.Windows.Forms.Label
+  Friend WithEvents lbl顧客 As System.Windows.Forms.Label
+  Friend WithEvents lbl客層 As System.Windows.Forms.Label
+  Friend WithEvents lbl酒級 As System.Windows.Forms.Label
+  Friend WithEvents lbl棚番号 As System.Windows.Forms.Label
+  Friend WithEvents lbl端末番号 As System.Windows.Forms.Label
+  Friend WithEvents txt仕入From As NnsTextBox.NnsTextBox
+  Friend WithEvents txtメーカーFrom As NnsTextBox.NnsTextBox
+  Friend WithEvents txtクラスFrom As NnsTextBox.NnsTextBox
+  Friend WithEvents txt商品From As NnsTextBox.NnsTextBox
+  Friend WithEvents txt商品To As NnsTextBox.NnsTextBox
+  Friend WithEvents txtクラスTo As NnsTextBox.NnsTextBox
+  Friend WithEvents txtメーカーTo As NnsTextBox.NnsTextBox
+  Friend WithEvents txt仕入To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt日付To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt部門To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt分類To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt大分類To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt店舗To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt時間To As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl商品から As System.Windows.Forms.Label
+  Friend WithEvents lblクラスから As System.Windows.Forms.Label
+  Friend WithEvents lblメーカーから As System.Windows.Forms.Label
+  Friend WithEvents lbl仕入から As System.Windows.Forms.Label
+  Friend WithEvents lbl日付から As System.Windows.Forms.Label
+  Friend WithEvents lbl部門から As System.Windows.Forms.Label
+  Friend WithEvents lbl分類から As System.Windows.Forms.Label
+  Friend WithEvents lbl大分類から As System.Windows.Forms.Label
+  Friend WithEvents lbl店舗から As System.Windows.Forms.Label
+  Friend WithEvents lbl時間から As System.Windows.Forms.Label
+  Friend WithEvents lbl担当から As System.Windows.Forms.Label
+  Friend WithEvents txt担当To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt担当From As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl顧客から As System.Windows.Forms.Label
+  Friend WithEvents txt顧客To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt顧客From As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl客層から As System.Windows.Forms.Label
+  Friend WithEvents txt客層To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt客層From As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl酒級から As System.Windows.Forms.Label
+  Friend WithEvents txt酒級To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt酒級From As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl棚番号から As System.Windows.Forms.Label
+  Friend WithEvents txt棚番号To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt棚番号From As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl端末番号から As System.Windows.Forms.Label
+  Friend WithEvents txt端末番号To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt端末番号From As NnsTextBox.NnsTextBox
+  Friend WithEvents lblレジ番号から As System.Windows.Forms.Label
+  Friend WithEvents txtレジ番号To As NnsTextBox.NnsTextBox
+  Friend WithEvents txtレジ番号From As NnsTextBox.NnsTextBox
+  Friend WithEvents lblレジ番号 As System.Windows.Forms.Label
+  Friend WithEvents lbl区分から As System.Windows.Forms.Label
+  Friend WithEvents txt区分To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt区分From As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl区分 As System.Windows.Forms.Label
+  Friend WithEvents lbl振替区分から As System.Windows.Forms.Label
+  Friend WithEvents txt振替区分To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt振替区分From As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl振替区分 As System.Windows.Forms.Label
+  Friend WithEvents lbl伝票番号から As System.Windows.Forms.Label
+  Friend WithEvents txt伝票番号To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt伝票番号From As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl伝票番号 As System.Windows.Forms.Label
+  Friend WithEvents lbl日付NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl時間NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl店舗NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl大分類NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl分類NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lblメーカーNmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl仕入NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl部門NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lblクラスNmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl商品NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl商品NmTo As System.Windows.Forms.Label
+  Friend WithEvents lblクラスNmTo As System.Windows.Forms.Label
+  Friend WithEvents lblメーカーNmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl仕入NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl部門NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl分類NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl大分類NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl店舗NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl時間NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl日付NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl日付Note As System.Windows.Forms.Label
+  Friend WithEvents lbl時間Note As System.Windows.Forms.Label
+  Friend WithEvents lbl店舗Note As System.Windows.Forms.Label
+  Friend WithEvents lbl大分類Note As System.Windows.Forms.Label
+  Friend WithEvents lbl分類Note As System.Windows.Forms.Label
+  Friend WithEvents lbl部門Note As System.Windows.Forms.Label
+  Friend WithEvents lbl仕入Note As System.Windows.Forms.Label
+  Friend WithEvents lblメーカーNote As System.Windows.Forms.Label
+  Friend WithEvents lblクラスNote As System.Windows.Forms.Label
+  Friend WithEvents lbl商品Note As System.Windows.Forms.Label
+  Friend WithEvents lbl伝票番号NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl振替区分NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl区分NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl端末番号NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl棚番号NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lblレジ番号NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl酒級NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl客層NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl顧客NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl担当NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl伝票番号NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl振替区分NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl区分NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl端末番号NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl棚番号NmTo As System.Windows.Forms.Label
+  Friend WithEvents lblレジ番号NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl酒級NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl客層NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl顧客NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl担当NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl担当Note As System.Windows.Forms.Label
+  Friend WithEvents lbl顧客Note As System.Windows.Forms.Label
+  Friend WithEvents lbl客層Note As System.Windows.Forms.Label
+  Friend WithEvents lbl酒級Note As System.Windows.Forms.Label
+  Friend WithEvents lblレジ番号Note As System.Windows.Forms.Label
+  Friend WithEvents lbl棚番号Note As System.Windows.Forms.Label
+  Friend WithEvents lbl端末番号Note As System.Windows.Forms.Label
+  Friend WithEvents lbl区分Note As System.Windows.Forms.Label
+  Friend WithEvents lbl振替区分Note As System.Windows.Forms.Label
+  Friend WithEvents lbl伝票番号Note As System.Windows.Forms.Label
+  Friend WithEvents lbl特売 As System.Windows.Forms.Label
+  Friend WithEvents lbl委託 As System.Windows.Forms.Label
+  Friend WithEvents lbl移動先店舗 As System.Windows.Forms.Label
+  Friend WithEvents lbl年月 As System.Windows.Forms.Label
+  Friend WithEvents lbl伝票日付 As System.Windows.Forms.Label
+  Friend WithEvents lbl入荷日付 As System.Windows.Forms.Label
+  Friend WithEvents lbl発注日付 As System.Windows.Forms.Label
+  Friend WithEvents lblダミー1 As System.Windows.Forms.Label
+  Friend WithEvents lblダミー2 As System.Windows.Forms.Label
+  Friend WithEvents lblダミー3 As System.Windows.Forms.Label
+  Friend WithEvents txt特売From As NnsTextBox.NnsTextBox
+  Friend WithEvents txt委託From As NnsTextBox.NnsTextBox
+  Friend WithEvents txt移動先店舗From As NnsTextBox.NnsTextBox
+  Friend WithEvents txt年月From As NnsTextBox.NnsTextBox
+  Friend WithEvents txt伝票日付From As NnsTextBox.NnsTextBox
+  Friend WithEvents txt入荷日付From As NnsTextBox.NnsTextBox
+  Friend WithEvents txt発注日付From As NnsTextBox.NnsTextBox
+  Friend WithEvents txtダミー1From As NnsTextBox.NnsTextBox
+  Friend WithEvents txtダミー2From As NnsTextBox.NnsTextBox
+  Friend WithEvents txtダミー3From As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl特売から As System.Windows.Forms.Label
+  Friend WithEvents lbl年月から As System.Windows.Forms.Label
+  Friend WithEvents lbl委託から As System.Windows.Forms.Label
+  Friend WithEvents lbl移動先店舗から As System.Windows.Forms.Label
+  Friend WithEvents lbl伝票日付から As System.Windows.Forms.Label
+  Friend WithEvents lbl入荷日付から As System.Windows.Forms.Label
+  Friend WithEvents lbl発注日付から As System.Windows.Forms.Label
+  Friend WithEvents lblダミー1から As System.Windows.Forms.Label
+  Friend WithEvents lblダミー2から As System.Windows.Forms.Label
+  Friend WithEvents lblダミー3から As System.Windows.Forms.Label
+  Friend WithEvents txt特売To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt委託To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt移動先店舗To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt年月To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt伝票日付To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt入荷日付To As NnsTextBox.NnsTextBox
+  Friend WithEvents txt発注日付To As NnsTextBox.NnsTextBox
+  Friend WithEvents txtダミー1To As NnsTextBox.NnsTextBox
+  Friend WithEvents txtダミー2To As NnsTextBox.NnsTextBox
+  Friend WithEvents txtダミー3To As NnsTextBox.NnsTextBox
+  Friend WithEvents lbl特売NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl委託NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl移動先店舗NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl年月NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl伝票日付NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl入荷日付NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl発注日付NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lblダミー1NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lblダミー2NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lblダミー3NmFrom As System.Windows.Forms.Label
+  Friend WithEvents lbl特売NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl委託NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl移動先店舗NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl年月NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl伝票日付NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl入荷日付NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl発注日付NmTo As System.Windows.Forms.Label
+  Friend WithEvents lblダミー1NmTo As System.Windows.Forms.Label
+  Friend WithEvents lblダミー2NmTo As System.Windows.Forms.Label
+  Friend WithEvents lblダミー3NmTo As System.Windows.Forms.Label
+  Friend WithEvents lbl特売Note As System.Windows.Forms.Label
+  Friend WithEvents lbl委託Note As System.Windows.Forms.Label
+  Friend WithEvents lbl移動先店舗Note As System.Windows.Forms.Label
+  Friend WithEvents lbl年月Note As System.Windows.Forms.Label
+  Friend WithEvents lbl伝票日付Note As System.Windows.Forms.Label
+  Friend WithEvents lbl入荷日付Note As System.Windows.Forms.Label
+  Friend WithEvents lbl発注日付Note As System.Windows.Forms.Label
+  Friend WithEvents lblダミー1Note As System.Windows.Forms.Label
+  Friend WithEvents lblダミー2Note As System.Windows.Forms.Label
+  Friend WithEvents lblダミー3Note As System.Windows.Forms.Label
+  Friend WithEvents gbxMain1 As System.Windows.Forms.GroupBox
+  Friend WithEvents rbn4_1 As System.Windows.Forms.RadioButton
+  Friend WithEvents rbn3_1 As System.Windows.Forms.RadioButton
+  Friend WithEvents rbn2_1 As System.Windows.Forms.RadioButton
+  Friend WithEvents rbn1_1 As System.Windows.Forms.RadioButton
+  Friend WithEvents gbxMain2 As System.Windows.Forms.GroupBox
+  Friend WithEvents rbn4_2 As System.Windows.Forms.RadioButton
+  Friend WithEvents rbn3_2 As System.Windows.Forms.RadioButton
+  Friend WithEvents rbn2_2 As System.Windows.Forms.RadioButton
+  Friend WithEvents rbn1_2 As System.Windows.Forms.RadioButton
+  Friend WithEvents mclMCalenderFrom As System.Windows.Forms.MonthCalendar
+  Friend WithEvents mclMCalenderTo As System.Windows.Forms.MonthCalendar
+  Friend WithEvents cbo移動先店舗From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo特売From As System.Windows.Forms.ComboBox
+  Friend WithEvents cboレジ番号From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo顧客From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo担当From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo商品From As System.Windows.Forms.ComboBox
+  Friend WithEvents cboクラスFrom As System.Windows.Forms.ComboBox
+  Friend WithEvents cboメーカーFrom As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo仕入From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo部門From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo分類From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo大分類From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo店舗From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo年月From As System.Windows.Forms.ComboBox
+  Friend WithEvents cboダミー3From As System.Windows.Forms.ComboBox
+  Friend WithEvents cboダミー2From As System.Windows.Forms.ComboBox
+  Friend WithEvents cboダミー1From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo発注日付From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo入荷日付From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo伝票日付From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo委託From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo伝票番号From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo振替区分From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo区分From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo端末番号From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo棚番号From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo酒級From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo客層From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo時間From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo日付From As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo年月To As System.Windows.Forms.ComboBox
+  Friend WithEvents cboダミー3To As System.Windows.Forms.ComboBox
+  Friend WithEvents cboダミー2To As System.Windows.Forms.ComboBox
+  Friend WithEvents cboダミー1To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo発注日付To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo入荷日付To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo伝票日付To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo委託To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo伝票番号To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo振替区分To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo区分To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo端末番号To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo棚番号To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo酒級To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo客層To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo時間To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo日付To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo移動先店舗To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo特売To As System.Windows.Forms.ComboBox
+  Friend WithEvents cboレジ番号To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo顧客To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo担当To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo商品To As System.Windows.Forms.ComboBox
+  Friend WithEvents cboクラスTo As System.Windows.Forms.ComboBox
+  Friend WithEvents cboメーカーTo As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo仕入To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo部門To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo分類To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo大分類To As System.Windows.Forms.ComboBox
+  Friend WithEvents cbo店舗To As System.Windows.Forms.ComboBox
+
   'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
   'Windows フォーム デザイナを使用して変更できます。  
   'コード エディタを使って変更しないでください。
