@@ -826,7 +826,7 @@ Partial Class mFrmMT0210
         Me.txt商品From.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt商品From.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt商品From.Location = New System.Drawing.Point(168, 511)
-        Me.txt商品From.MaxLength = 5
+        Me.txt商品From.MaxLength = 13
         Me.txt商品From.Name = "txt商品From"
         Me.txt商品From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全半角
         Me.txt商品From.NnsDecimal = 0
@@ -855,7 +855,7 @@ Partial Class mFrmMT0210
         Me.txt商品To.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt商品To.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.txt商品To.Location = New System.Drawing.Point(515, 511)
-        Me.txt商品To.MaxLength = 5
+        Me.txt商品To.MaxLength = 13
         Me.txt商品To.Name = "txt商品To"
         Me.txt商品To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.全半角
         Me.txt商品To.NnsDecimal = 0

@@ -30,6 +30,20 @@ Public Class mFrmMT0210Tests
         Assert.Equal(4, rbns.Count)
         Assert.InRange(rbns(1).Left - rbns(0).Left, rbns(2).Left - rbns(1).Left - 1, rbns(2).Left - rbns(1).Left + 1)
       Next
+
+      For Each side As String In {"From", "To"}
+        Dim shohin As NnsTextBox.NnsTextBox = DirectCast(frm.Controls("txt商品" & side), NnsTextBox.NnsTextBox)
+        shohin.Enabled = True
+        shohin.Visible = True
+        shohin.Focus()
+        Application.DoEvents()
+        'Types a full 13-digit product code as WM_CHAR messages, as the keyboard sends them.
+        Dim wndProc = GetType(TextBox).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        For Each c As Char In "4901234567894"
+          wndProc.Invoke(shohin, {Message.Create(shohin.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+        Assert.Equal("4901234567894", shohin.Text)
+      Next
     End Using
   End Sub
 
