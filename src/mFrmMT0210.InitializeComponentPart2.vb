@@ -17,7 +17,7 @@ Partial Class mFrmMT0210
         Me.txtクラスTo.NnsOnlyChar = ""
         Me.txtクラスTo.NnsSelAll = True
         Me.txtクラスTo.Nnsﾏｲﾅｽ = False
-        Me.txtクラスTo.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txtクラスTo.Size = New System.Drawing.Size(183, 28)
         Me.txtクラスTo.TabIndex = 82
         Me.txtクラスTo.Tag = "18"
         Me.txtクラスTo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -46,7 +46,7 @@ Partial Class mFrmMT0210
         Me.txtメーカーTo.NnsOnlyChar = ""
         Me.txtメーカーTo.NnsSelAll = True
         Me.txtメーカーTo.Nnsﾏｲﾅｽ = False
-        Me.txtメーカーTo.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txtメーカーTo.Size = New System.Drawing.Size(183, 28)
         Me.txtメーカーTo.TabIndex = 81
         Me.txtメーカーTo.Tag = "16"
         Me.txtメーカーTo.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -75,7 +75,7 @@ Partial Class mFrmMT0210
         Me.txt仕入To.NnsOnlyChar = ""
         Me.txt仕入To.NnsSelAll = True
         Me.txt仕入To.Nnsﾏｲﾅｽ = False
-        Me.txt仕入To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt仕入To.Size = New System.Drawing.Size(183, 28)
         Me.txt仕入To.TabIndex = 80
         Me.txt仕入To.Tag = "14"
         Me.txt仕入To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -105,7 +105,7 @@ Partial Class mFrmMT0210
         Me.txt日付To.NnsOnlyChar = ""
         Me.txt日付To.NnsSelAll = True
         Me.txt日付To.Nnsﾏｲﾅｽ = False
-        Me.txt日付To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt日付To.Size = New System.Drawing.Size(183, 28)
         Me.txt日付To.TabIndex = 74
         Me.txt日付To.Tag = "2"
         Me.txt日付To.Text = "12345678901234"
@@ -135,7 +135,7 @@ Partial Class mFrmMT0210
         Me.txt部門To.NnsOnlyChar = ""
         Me.txt部門To.NnsSelAll = True
         Me.txt部門To.Nnsﾏｲﾅｽ = False
-        Me.txt部門To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt部門To.Size = New System.Drawing.Size(183, 28)
         Me.txt部門To.TabIndex = 79
         Me.txt部門To.Tag = "12"
         Me.txt部門To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -164,7 +164,7 @@ Partial Class mFrmMT0210
         Me.txt分類To.NnsOnlyChar = ""
         Me.txt分類To.NnsSelAll = True
         Me.txt分類To.Nnsﾏｲﾅｽ = False
-        Me.txt分類To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt分類To.Size = New System.Drawing.Size(183, 28)
         Me.txt分類To.TabIndex = 78
         Me.txt分類To.Tag = "10"
         Me.txt分類To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -193,7 +193,7 @@ Partial Class mFrmMT0210
         Me.txt大分類To.NnsOnlyChar = ""
         Me.txt大分類To.NnsSelAll = True
         Me.txt大分類To.Nnsﾏｲﾅｽ = False
-        Me.txt大分類To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt大分類To.Size = New System.Drawing.Size(183, 28)
         Me.txt大分類To.TabIndex = 77
         Me.txt大分類To.Tag = "8"
         Me.txt大分類To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -222,7 +222,7 @@ Partial Class mFrmMT0210
         Me.txt店舗To.NnsOnlyChar = ""
         Me.txt店舗To.NnsSelAll = True
         Me.txt店舗To.Nnsﾏｲﾅｽ = False
-        Me.txt店舗To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt店舗To.Size = New System.Drawing.Size(183, 28)
         Me.txt店舗To.TabIndex = 76
         Me.txt店舗To.Tag = "6"
         Me.txt店舗To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -252,7 +252,7 @@ Partial Class mFrmMT0210
         Me.txt時間To.NnsOnlyChar = ""
         Me.txt時間To.NnsSelAll = True
         Me.txt時間To.Nnsﾏｲﾅｽ = False
-        Me.txt時間To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt時間To.Size = New System.Drawing.Size(183, 28)
         Me.txt時間To.TabIndex = 75
         Me.txt時間To.Tag = "4"
         Me.txt時間To.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -266,7 +266,7 @@ Partial Class mFrmMT0210
         Me.lbl商品から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl商品から.Location = New System.Drawing.Point(436, 512)
         Me.lbl商品から.Name = "lbl商品から"
-        Me.lbl商品から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl商品から.Size = New System.Drawing.Size(30, 28)
         Me.lbl商品から.TabIndex = 93
         Me.lbl商品から.Text = "～"
         Me.lbl商品から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -280,7 +280,7 @@ Partial Class mFrmMT0210
         Me.lblクラスから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblクラスから.Location = New System.Drawing.Point(436, 465)
         Me.lblクラスから.Name = "lblクラスから"
-        Me.lblクラスから.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lblクラスから.Size = New System.Drawing.Size(30, 28)
         Me.lblクラスから.TabIndex = 92
         Me.lblクラスから.Text = "～"
         Me.lblクラスから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -294,7 +294,7 @@ Partial Class mFrmMT0210
         Me.lblメーカーから.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblメーカーから.Location = New System.Drawing.Point(436, 415)
         Me.lblメーカーから.Name = "lblメーカーから"
-        Me.lblメーカーから.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lblメーカーから.Size = New System.Drawing.Size(30, 28)
         Me.lblメーカーから.TabIndex = 91
         Me.lblメーカーから.Text = "～"
         Me.lblメーカーから.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -308,7 +308,7 @@ Partial Class mFrmMT0210
         Me.lbl仕入から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl仕入から.Location = New System.Drawing.Point(436, 372)
         Me.lbl仕入から.Name = "lbl仕入から"
-        Me.lbl仕入から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl仕入から.Size = New System.Drawing.Size(30, 28)
         Me.lbl仕入から.TabIndex = 90
         Me.lbl仕入から.Text = "～"
         Me.lbl仕入から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -322,7 +322,7 @@ Partial Class mFrmMT0210
         Me.lbl日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl日付から.Location = New System.Drawing.Point(436, 95)
         Me.lbl日付から.Name = "lbl日付から"
-        Me.lbl日付から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl日付から.Size = New System.Drawing.Size(30, 28)
         Me.lbl日付から.TabIndex = 89
         Me.lbl日付から.Text = "～"
         Me.lbl日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -336,7 +336,7 @@ Partial Class mFrmMT0210
         Me.lbl部門から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl部門から.Location = New System.Drawing.Point(436, 327)
         Me.lbl部門から.Name = "lbl部門から"
-        Me.lbl部門から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl部門から.Size = New System.Drawing.Size(30, 28)
         Me.lbl部門から.TabIndex = 88
         Me.lbl部門から.Text = "～"
         Me.lbl部門から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -350,7 +350,7 @@ Partial Class mFrmMT0210
         Me.lbl分類から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl分類から.Location = New System.Drawing.Point(436, 274)
         Me.lbl分類から.Name = "lbl分類から"
-        Me.lbl分類から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl分類から.Size = New System.Drawing.Size(30, 28)
         Me.lbl分類から.TabIndex = 85
         Me.lbl分類から.Text = "～"
         Me.lbl分類から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -364,7 +364,7 @@ Partial Class mFrmMT0210
         Me.lbl大分類から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl大分類から.Location = New System.Drawing.Point(436, 229)
         Me.lbl大分類から.Name = "lbl大分類から"
-        Me.lbl大分類から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl大分類から.Size = New System.Drawing.Size(30, 28)
         Me.lbl大分類から.TabIndex = 84
         Me.lbl大分類から.Text = "～"
         Me.lbl大分類から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -378,7 +378,7 @@ Partial Class mFrmMT0210
         Me.lbl店舗から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl店舗から.Location = New System.Drawing.Point(436, 182)
         Me.lbl店舗から.Name = "lbl店舗から"
-        Me.lbl店舗から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl店舗から.Size = New System.Drawing.Size(30, 28)
         Me.lbl店舗から.TabIndex = 87
         Me.lbl店舗から.Text = "～"
         Me.lbl店舗から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -392,7 +392,7 @@ Partial Class mFrmMT0210
         Me.lbl時間から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl時間から.Location = New System.Drawing.Point(436, 141)
         Me.lbl時間から.Name = "lbl時間から"
-        Me.lbl時間から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl時間から.Size = New System.Drawing.Size(30, 28)
         Me.lbl時間から.TabIndex = 86
         Me.lbl時間から.Text = "～"
         Me.lbl時間から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -404,9 +404,9 @@ Partial Class mFrmMT0210
         Me.lbl担当から.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl担当から.Enabled = False
         Me.lbl担当から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl担当から.Location = New System.Drawing.Point(436, C_Left_F)
+        Me.lbl担当から.Location = New System.Drawing.Point(436, 570)
         Me.lbl担当から.Name = "lbl担当から"
-        Me.lbl担当から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl担当から.Size = New System.Drawing.Size(30, 28)
         Me.lbl担当から.TabIndex = 106
         Me.lbl担当から.Text = "～"
         Me.lbl担当から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -417,7 +417,7 @@ Partial Class mFrmMT0210
         Me.txt担当To.Enabled = False
         Me.txt担当To.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt担当To.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt担当To.Location = New System.Drawing.Point(515, C_Left_F)
+        Me.txt担当To.Location = New System.Drawing.Point(515, 570)
         Me.txt担当To.MaxLength = 5
         Me.txt担当To.Name = "txt担当To"
         Me.txt担当To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -435,7 +435,7 @@ Partial Class mFrmMT0210
         Me.txt担当To.NnsOnlyChar = ""
         Me.txt担当To.NnsSelAll = True
         Me.txt担当To.Nnsﾏｲﾅｽ = False
-        Me.txt担当To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt担当To.Size = New System.Drawing.Size(183, 28)
         Me.txt担当To.TabIndex = 105
         Me.txt担当To.Tag = "22"
         Me.txt担当To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -446,7 +446,7 @@ Partial Class mFrmMT0210
         Me.txt担当From.Enabled = False
         Me.txt担当From.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt担当From.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt担当From.Location = New System.Drawing.Point(168, C_Left_F)
+        Me.txt担当From.Location = New System.Drawing.Point(168, 570)
         Me.txt担当From.MaxLength = 5
         Me.txt担当From.Name = "txt担当From"
         Me.txt担当From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -464,7 +464,7 @@ Partial Class mFrmMT0210
         Me.txt担当From.NnsOnlyChar = ""
         Me.txt担当From.NnsSelAll = True
         Me.txt担当From.Nnsﾏｲﾅｽ = False
-        Me.txt担当From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt担当From.Size = New System.Drawing.Size(183, 28)
         Me.txt担当From.TabIndex = 104
         Me.txt担当From.Tag = "21"
         Me.txt担当From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -476,9 +476,9 @@ Partial Class mFrmMT0210
         Me.lbl顧客から.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl顧客から.Enabled = False
         Me.lbl顧客から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl顧客から.Location = New System.Drawing.Point(436, C_Left_F)
+        Me.lbl顧客から.Location = New System.Drawing.Point(436, 570)
         Me.lbl顧客から.Name = "lbl顧客から"
-        Me.lbl顧客から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl顧客から.Size = New System.Drawing.Size(30, 28)
         Me.lbl顧客から.TabIndex = 110
         Me.lbl顧客から.Text = "～"
         Me.lbl顧客から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -489,7 +489,7 @@ Partial Class mFrmMT0210
         Me.txt顧客To.Enabled = False
         Me.txt顧客To.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt顧客To.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt顧客To.Location = New System.Drawing.Point(515, C_Left_F)
+        Me.txt顧客To.Location = New System.Drawing.Point(515, 570)
         Me.txt顧客To.MaxLength = 13
         Me.txt顧客To.Name = "txt顧客To"
         Me.txt顧客To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -507,7 +507,7 @@ Partial Class mFrmMT0210
         Me.txt顧客To.NnsOnlyChar = ""
         Me.txt顧客To.NnsSelAll = True
         Me.txt顧客To.Nnsﾏｲﾅｽ = False
-        Me.txt顧客To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt顧客To.Size = New System.Drawing.Size(183, 28)
         Me.txt顧客To.TabIndex = 109
         Me.txt顧客To.Tag = "24"
         Me.txt顧客To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -518,7 +518,7 @@ Partial Class mFrmMT0210
         Me.txt顧客From.Enabled = False
         Me.txt顧客From.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt顧客From.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt顧客From.Location = New System.Drawing.Point(168, C_Left_F)
+        Me.txt顧客From.Location = New System.Drawing.Point(168, 570)
         Me.txt顧客From.MaxLength = 13
         Me.txt顧客From.Name = "txt顧客From"
         Me.txt顧客From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -536,7 +536,7 @@ Partial Class mFrmMT0210
         Me.txt顧客From.NnsOnlyChar = ""
         Me.txt顧客From.NnsSelAll = True
         Me.txt顧客From.Nnsﾏｲﾅｽ = False
-        Me.txt顧客From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt顧客From.Size = New System.Drawing.Size(183, 28)
         Me.txt顧客From.TabIndex = 108
         Me.txt顧客From.Tag = "23"
         Me.txt顧客From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -548,9 +548,9 @@ Partial Class mFrmMT0210
         Me.lbl客層から.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl客層から.Enabled = False
         Me.lbl客層から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl客層から.Location = New System.Drawing.Point(436, C_Left_F)
+        Me.lbl客層から.Location = New System.Drawing.Point(436, 570)
         Me.lbl客層から.Name = "lbl客層から"
-        Me.lbl客層から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl客層から.Size = New System.Drawing.Size(30, 28)
         Me.lbl客層から.TabIndex = 114
         Me.lbl客層から.Text = "～"
         Me.lbl客層から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -561,7 +561,7 @@ Partial Class mFrmMT0210
         Me.txt客層To.Enabled = False
         Me.txt客層To.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt客層To.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt客層To.Location = New System.Drawing.Point(515, C_Left_F)
+        Me.txt客層To.Location = New System.Drawing.Point(515, 570)
         Me.txt客層To.MaxLength = 3
         Me.txt客層To.Name = "txt客層To"
         Me.txt客層To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -579,7 +579,7 @@ Partial Class mFrmMT0210
         Me.txt客層To.NnsOnlyChar = ""
         Me.txt客層To.NnsSelAll = True
         Me.txt客層To.Nnsﾏｲﾅｽ = False
-        Me.txt客層To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt客層To.Size = New System.Drawing.Size(183, 28)
         Me.txt客層To.TabIndex = 113
         Me.txt客層To.Tag = "26"
         Me.txt客層To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -590,7 +590,7 @@ Partial Class mFrmMT0210
         Me.txt客層From.Enabled = False
         Me.txt客層From.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt客層From.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt客層From.Location = New System.Drawing.Point(168, C_Left_F)
+        Me.txt客層From.Location = New System.Drawing.Point(168, 570)
         Me.txt客層From.MaxLength = 3
         Me.txt客層From.Name = "txt客層From"
         Me.txt客層From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -608,7 +608,7 @@ Partial Class mFrmMT0210
         Me.txt客層From.NnsOnlyChar = ""
         Me.txt客層From.NnsSelAll = True
         Me.txt客層From.Nnsﾏｲﾅｽ = False
-        Me.txt客層From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt客層From.Size = New System.Drawing.Size(183, 28)
         Me.txt客層From.TabIndex = 112
         Me.txt客層From.Tag = "25"
         Me.txt客層From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -620,9 +620,9 @@ Partial Class mFrmMT0210
         Me.lbl酒級から.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl酒級から.Enabled = False
         Me.lbl酒級から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl酒級から.Location = New System.Drawing.Point(436, C_Left_F)
+        Me.lbl酒級から.Location = New System.Drawing.Point(436, 570)
         Me.lbl酒級から.Name = "lbl酒級から"
-        Me.lbl酒級から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl酒級から.Size = New System.Drawing.Size(30, 28)
         Me.lbl酒級から.TabIndex = 118
         Me.lbl酒級から.Text = "～"
         Me.lbl酒級から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -633,7 +633,7 @@ Partial Class mFrmMT0210
         Me.txt酒級To.Enabled = False
         Me.txt酒級To.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt酒級To.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt酒級To.Location = New System.Drawing.Point(515, C_Left_F)
+        Me.txt酒級To.Location = New System.Drawing.Point(515, 570)
         Me.txt酒級To.MaxLength = 2
         Me.txt酒級To.Name = "txt酒級To"
         Me.txt酒級To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -651,7 +651,7 @@ Partial Class mFrmMT0210
         Me.txt酒級To.NnsOnlyChar = ""
         Me.txt酒級To.NnsSelAll = True
         Me.txt酒級To.Nnsﾏｲﾅｽ = False
-        Me.txt酒級To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt酒級To.Size = New System.Drawing.Size(183, 28)
         Me.txt酒級To.TabIndex = 117
         Me.txt酒級To.Tag = "28"
         Me.txt酒級To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -662,7 +662,7 @@ Partial Class mFrmMT0210
         Me.txt酒級From.Enabled = False
         Me.txt酒級From.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt酒級From.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt酒級From.Location = New System.Drawing.Point(168, C_Left_F)
+        Me.txt酒級From.Location = New System.Drawing.Point(168, 570)
         Me.txt酒級From.MaxLength = 2
         Me.txt酒級From.Name = "txt酒級From"
         Me.txt酒級From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -680,7 +680,7 @@ Partial Class mFrmMT0210
         Me.txt酒級From.NnsOnlyChar = ""
         Me.txt酒級From.NnsSelAll = True
         Me.txt酒級From.Nnsﾏｲﾅｽ = False
-        Me.txt酒級From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt酒級From.Size = New System.Drawing.Size(183, 28)
         Me.txt酒級From.TabIndex = 116
         Me.txt酒級From.Tag = "27"
         Me.txt酒級From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -692,9 +692,9 @@ Partial Class mFrmMT0210
         Me.lbl棚番号から.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl棚番号から.Enabled = False
         Me.lbl棚番号から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl棚番号から.Location = New System.Drawing.Point(436, C_Left_F)
+        Me.lbl棚番号から.Location = New System.Drawing.Point(436, 570)
         Me.lbl棚番号から.Name = "lbl棚番号から"
-        Me.lbl棚番号から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl棚番号から.Size = New System.Drawing.Size(30, 28)
         Me.lbl棚番号から.TabIndex = 122
         Me.lbl棚番号から.Text = "～"
         Me.lbl棚番号から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -705,7 +705,7 @@ Partial Class mFrmMT0210
         Me.txt棚番号To.Enabled = False
         Me.txt棚番号To.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt棚番号To.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt棚番号To.Location = New System.Drawing.Point(515, C_Left_F)
+        Me.txt棚番号To.Location = New System.Drawing.Point(515, 570)
         Me.txt棚番号To.MaxLength = 8
         Me.txt棚番号To.Name = "txt棚番号To"
         Me.txt棚番号To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -723,7 +723,7 @@ Partial Class mFrmMT0210
         Me.txt棚番号To.NnsOnlyChar = ""
         Me.txt棚番号To.NnsSelAll = True
         Me.txt棚番号To.Nnsﾏｲﾅｽ = False
-        Me.txt棚番号To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt棚番号To.Size = New System.Drawing.Size(183, 28)
         Me.txt棚番号To.TabIndex = 121
         Me.txt棚番号To.Tag = "32"
         Me.txt棚番号To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -734,7 +734,7 @@ Partial Class mFrmMT0210
         Me.txt棚番号From.Enabled = False
         Me.txt棚番号From.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt棚番号From.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt棚番号From.Location = New System.Drawing.Point(168, C_Left_F)
+        Me.txt棚番号From.Location = New System.Drawing.Point(168, 570)
         Me.txt棚番号From.MaxLength = 8
         Me.txt棚番号From.Name = "txt棚番号From"
         Me.txt棚番号From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -752,7 +752,7 @@ Partial Class mFrmMT0210
         Me.txt棚番号From.NnsOnlyChar = ""
         Me.txt棚番号From.NnsSelAll = True
         Me.txt棚番号From.Nnsﾏｲﾅｽ = False
-        Me.txt棚番号From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt棚番号From.Size = New System.Drawing.Size(183, 28)
         Me.txt棚番号From.TabIndex = 120
         Me.txt棚番号From.Tag = "31"
         Me.txt棚番号From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -764,9 +764,9 @@ Partial Class mFrmMT0210
         Me.lbl端末番号から.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl端末番号から.Enabled = False
         Me.lbl端末番号から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl端末番号から.Location = New System.Drawing.Point(436, C_Left_F)
+        Me.lbl端末番号から.Location = New System.Drawing.Point(436, 570)
         Me.lbl端末番号から.Name = "lbl端末番号から"
-        Me.lbl端末番号から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl端末番号から.Size = New System.Drawing.Size(30, 28)
         Me.lbl端末番号から.TabIndex = 126
         Me.lbl端末番号から.Text = "～"
         Me.lbl端末番号から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -777,7 +777,7 @@ Partial Class mFrmMT0210
         Me.txt端末番号To.Enabled = False
         Me.txt端末番号To.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt端末番号To.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt端末番号To.Location = New System.Drawing.Point(515, C_Left_F)
+        Me.txt端末番号To.Location = New System.Drawing.Point(515, 570)
         Me.txt端末番号To.MaxLength = 4
         Me.txt端末番号To.Name = "txt端末番号To"
         Me.txt端末番号To.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -795,7 +795,7 @@ Partial Class mFrmMT0210
         Me.txt端末番号To.NnsOnlyChar = ""
         Me.txt端末番号To.NnsSelAll = True
         Me.txt端末番号To.Nnsﾏｲﾅｽ = False
-        Me.txt端末番号To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt端末番号To.Size = New System.Drawing.Size(183, 28)
         Me.txt端末番号To.TabIndex = 125
         Me.txt端末番号To.Tag = "34"
         Me.txt端末番号To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -806,7 +806,7 @@ Partial Class mFrmMT0210
         Me.txt端末番号From.Enabled = False
         Me.txt端末番号From.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txt端末番号From.ImeMode = System.Windows.Forms.ImeMode.Off
-        Me.txt端末番号From.Location = New System.Drawing.Point(168, C_Left_F)
+        Me.txt端末番号From.Location = New System.Drawing.Point(168, 570)
         Me.txt端末番号From.MaxLength = 5
         Me.txt端末番号From.Name = "txt端末番号From"
         Me.txt端末番号From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数

@@ -8,7 +8,7 @@ Partial Public Class mFrmMT0210
         Me.lbl伝票日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl伝票日付から.Location = New System.Drawing.Point(394, 572)
         Me.lbl伝票日付から.Name = "lbl伝票日付から"
-        Me.lbl伝票日付から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl伝票日付から.Size = New System.Drawing.Size(30, 28)
         Me.lbl伝票日付から.TabIndex = 222
         Me.lbl伝票日付から.Text = "～"
         Me.lbl伝票日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -22,7 +22,7 @@ Partial Public Class mFrmMT0210
         Me.lbl入荷日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl入荷日付から.Location = New System.Drawing.Point(394, 572)
         Me.lbl入荷日付から.Name = "lbl入荷日付から"
-        Me.lbl入荷日付から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl入荷日付から.Size = New System.Drawing.Size(30, 28)
         Me.lbl入荷日付から.TabIndex = 222
         Me.lbl入荷日付から.Text = "～"
         Me.lbl入荷日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -36,7 +36,7 @@ Partial Public Class mFrmMT0210
         Me.lbl発注日付から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl発注日付から.Location = New System.Drawing.Point(394, 572)
         Me.lbl発注日付から.Name = "lbl発注日付から"
-        Me.lbl発注日付から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lbl発注日付から.Size = New System.Drawing.Size(30, 28)
         Me.lbl発注日付から.TabIndex = 222
         Me.lbl発注日付から.Text = "～"
         Me.lbl発注日付から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -50,7 +50,7 @@ Partial Public Class mFrmMT0210
         Me.lblダミー1から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblダミー1から.Location = New System.Drawing.Point(394, 572)
         Me.lblダミー1から.Name = "lblダミー1から"
-        Me.lblダミー1から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lblダミー1から.Size = New System.Drawing.Size(30, 28)
         Me.lblダミー1から.TabIndex = 222
         Me.lblダミー1から.Text = "～"
         Me.lblダミー1から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -64,7 +64,7 @@ Partial Public Class mFrmMT0210
         Me.lblダミー2から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblダミー2から.Location = New System.Drawing.Point(394, 572)
         Me.lblダミー2から.Name = "lblダミー2から"
-        Me.lblダミー2から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lblダミー2から.Size = New System.Drawing.Size(30, 28)
         Me.lblダミー2から.TabIndex = 222
         Me.lblダミー2から.Text = "～"
         Me.lblダミー2から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -78,7 +78,7 @@ Partial Public Class mFrmMT0210
         Me.lblダミー3から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblダミー3から.Location = New System.Drawing.Point(394, 572)
         Me.lblダミー3から.Name = "lblダミー3から"
-        Me.lblダミー3から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+        Me.lblダミー3から.Size = New System.Drawing.Size(30, 28)
         Me.lblダミー3から.TabIndex = 222
         Me.lblダミー3から.Text = "～"
         Me.lblダミー3から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -107,7 +107,7 @@ Partial Public Class mFrmMT0210
         Me.txt特売To.NnsOnlyChar = ""
         Me.txt特売To.NnsSelAll = True
         Me.txt特売To.Nnsﾏｲﾅｽ = False
-        Me.txt特売To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt特売To.Size = New System.Drawing.Size(183, 28)
         Me.txt特売To.TabIndex = 223
         Me.txt特売To.Tag = "42"
         Me.txt特売To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -136,7 +136,7 @@ Partial Public Class mFrmMT0210
         Me.txt委託To.NnsOnlyChar = "0,1"
         Me.txt委託To.NnsSelAll = True
         Me.txt委託To.Nnsﾏｲﾅｽ = False
-        Me.txt委託To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt委託To.Size = New System.Drawing.Size(183, 28)
         Me.txt委託To.TabIndex = 224
         Me.txt委託To.Tag = "44"
         Me.txt委託To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -165,7 +165,7 @@ Partial Public Class mFrmMT0210
         Me.txt移動先店舗To.NnsOnlyChar = ""
         Me.txt移動先店舗To.NnsSelAll = True
         Me.txt移動先店舗To.Nnsﾏｲﾅｽ = False
-        Me.txt移動先店舗To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt移動先店舗To.Size = New System.Drawing.Size(183, 28)
         Me.txt移動先店舗To.TabIndex = 225
         Me.txt移動先店舗To.Tag = "46"
         Me.txt移動先店舗To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -194,7 +194,7 @@ Partial Public Class mFrmMT0210
         Me.txt年月To.NnsOnlyChar = ""
         Me.txt年月To.NnsSelAll = True
         Me.txt年月To.Nnsﾏｲﾅｽ = False
-        Me.txt年月To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt年月To.Size = New System.Drawing.Size(183, 28)
         Me.txt年月To.TabIndex = 226
         Me.txt年月To.Tag = "48"
         Me.txt年月To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -223,7 +223,7 @@ Partial Public Class mFrmMT0210
         Me.txt伝票日付To.NnsOnlyChar = ""
         Me.txt伝票日付To.NnsSelAll = True
         Me.txt伝票日付To.Nnsﾏｲﾅｽ = False
-        Me.txt伝票日付To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt伝票日付To.Size = New System.Drawing.Size(183, 28)
         Me.txt伝票日付To.TabIndex = 227
         Me.txt伝票日付To.Tag = "50"
         Me.txt伝票日付To.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -252,7 +252,7 @@ Partial Public Class mFrmMT0210
         Me.txt入荷日付To.NnsOnlyChar = ""
         Me.txt入荷日付To.NnsSelAll = True
         Me.txt入荷日付To.Nnsﾏｲﾅｽ = False
-        Me.txt入荷日付To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt入荷日付To.Size = New System.Drawing.Size(183, 28)
         Me.txt入荷日付To.TabIndex = 227
         Me.txt入荷日付To.Tag = "52"
         Me.txt入荷日付To.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -281,7 +281,7 @@ Partial Public Class mFrmMT0210
         Me.txt発注日付To.NnsOnlyChar = ""
         Me.txt発注日付To.NnsSelAll = True
         Me.txt発注日付To.Nnsﾏｲﾅｽ = False
-        Me.txt発注日付To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt発注日付To.Size = New System.Drawing.Size(183, 28)
         Me.txt発注日付To.TabIndex = 227
         Me.txt発注日付To.Tag = "54"
         Me.txt発注日付To.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -310,7 +310,7 @@ Partial Public Class mFrmMT0210
         Me.txtダミー1To.NnsOnlyChar = ""
         Me.txtダミー1To.NnsSelAll = True
         Me.txtダミー1To.Nnsﾏｲﾅｽ = False
-        Me.txtダミー1To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txtダミー1To.Size = New System.Drawing.Size(183, 28)
         Me.txtダミー1To.TabIndex = 227
         Me.txtダミー1To.Tag = "56"
         Me.txtダミー1To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -339,7 +339,7 @@ Partial Public Class mFrmMT0210
         Me.txtダミー2To.NnsOnlyChar = ""
         Me.txtダミー2To.NnsSelAll = True
         Me.txtダミー2To.Nnsﾏｲﾅｽ = False
-        Me.txtダミー2To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txtダミー2To.Size = New System.Drawing.Size(183, 28)
         Me.txtダミー2To.TabIndex = 227
         Me.txtダミー2To.Tag = "58"
         Me.txtダミー2To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -368,7 +368,7 @@ Partial Public Class mFrmMT0210
         Me.txtダミー3To.NnsOnlyChar = ""
         Me.txtダミー3To.NnsSelAll = True
         Me.txtダミー3To.Nnsﾏｲﾅｽ = False
-        Me.txtダミー3To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txtダミー3To.Size = New System.Drawing.Size(183, 28)
         Me.txtダミー3To.TabIndex = 227
         Me.txtダミー3To.Tag = "60"
         Me.txtダミー3To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -384,7 +384,7 @@ Partial Public Class mFrmMT0210
         Me.lbl特売NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl特売NmFrom.Location = New System.Drawing.Point(130, 578)
         Me.lbl特売NmFrom.Name = "lbl特売NmFrom"
-        Me.lbl特売NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl特売NmFrom.Size = New System.Drawing.Size(202, 28)
         Me.lbl特売NmFrom.TabIndex = 233
         Me.lbl特売NmFrom.Text = "test1"
         Me.lbl特売NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -398,9 +398,9 @@ Partial Public Class mFrmMT0210
         Me.lbl委託NmFrom.Enabled = False
         Me.lbl委託NmFrom.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl委託NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lbl委託NmFrom.Location = New System.Drawing.Point(153, C_CalendarX_From)
+        Me.lbl委託NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lbl委託NmFrom.Name = "lbl委託NmFrom"
-        Me.lbl委託NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl委託NmFrom.Size = New System.Drawing.Size(202, 28)
         Me.lbl委託NmFrom.TabIndex = 234
         Me.lbl委託NmFrom.Text = "test1"
         Me.lbl委託NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -416,7 +416,7 @@ Partial Public Class mFrmMT0210
         Me.lbl移動先店舗NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl移動先店舗NmFrom.Location = New System.Drawing.Point(161, 578)
         Me.lbl移動先店舗NmFrom.Name = "lbl移動先店舗NmFrom"
-        Me.lbl移動先店舗NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl移動先店舗NmFrom.Size = New System.Drawing.Size(202, 28)
         Me.lbl移動先店舗NmFrom.TabIndex = 235
         Me.lbl移動先店舗NmFrom.Text = "test1"
         Me.lbl移動先店舗NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -432,7 +432,7 @@ Partial Public Class mFrmMT0210
         Me.lbl年月NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月NmFrom.Location = New System.Drawing.Point(142, 574)
         Me.lbl年月NmFrom.Name = "lbl年月NmFrom"
-        Me.lbl年月NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl年月NmFrom.Size = New System.Drawing.Size(202, 28)
         Me.lbl年月NmFrom.TabIndex = 236
         Me.lbl年月NmFrom.Text = "test1"
         Me.lbl年月NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -448,7 +448,7 @@ Partial Public Class mFrmMT0210
         Me.lbl伝票日付NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl伝票日付NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lbl伝票日付NmFrom.Name = "lbl伝票日付NmFrom"
-        Me.lbl伝票日付NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl伝票日付NmFrom.Size = New System.Drawing.Size(202, 28)
         Me.lbl伝票日付NmFrom.TabIndex = 237
         Me.lbl伝票日付NmFrom.Text = "test1"
         Me.lbl伝票日付NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -464,7 +464,7 @@ Partial Public Class mFrmMT0210
         Me.lbl入荷日付NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl入荷日付NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lbl入荷日付NmFrom.Name = "lbl入荷日付NmFrom"
-        Me.lbl入荷日付NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl入荷日付NmFrom.Size = New System.Drawing.Size(202, 28)
         Me.lbl入荷日付NmFrom.TabIndex = 237
         Me.lbl入荷日付NmFrom.Text = "test1"
         Me.lbl入荷日付NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -480,7 +480,7 @@ Partial Public Class mFrmMT0210
         Me.lbl発注日付NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl発注日付NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lbl発注日付NmFrom.Name = "lbl発注日付NmFrom"
-        Me.lbl発注日付NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl発注日付NmFrom.Size = New System.Drawing.Size(202, 28)
         Me.lbl発注日付NmFrom.TabIndex = 237
         Me.lbl発注日付NmFrom.Text = "test1"
         Me.lbl発注日付NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -496,7 +496,7 @@ Partial Public Class mFrmMT0210
         Me.lblダミー1NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblダミー1NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lblダミー1NmFrom.Name = "lblダミー1NmFrom"
-        Me.lblダミー1NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lblダミー1NmFrom.Size = New System.Drawing.Size(202, 28)
         Me.lblダミー1NmFrom.TabIndex = 237
         Me.lblダミー1NmFrom.Text = "test1"
         Me.lblダミー1NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -512,7 +512,7 @@ Partial Public Class mFrmMT0210
         Me.lblダミー2NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblダミー2NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lblダミー2NmFrom.Name = "lblダミー2NmFrom"
-        Me.lblダミー2NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lblダミー2NmFrom.Size = New System.Drawing.Size(202, 28)
         Me.lblダミー2NmFrom.TabIndex = 237
         Me.lblダミー2NmFrom.Text = "test1"
         Me.lblダミー2NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -528,7 +528,7 @@ Partial Public Class mFrmMT0210
         Me.lblダミー3NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblダミー3NmFrom.Location = New System.Drawing.Point(153, 577)
         Me.lblダミー3NmFrom.Name = "lblダミー3NmFrom"
-        Me.lblダミー3NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lblダミー3NmFrom.Size = New System.Drawing.Size(202, 28)
         Me.lblダミー3NmFrom.TabIndex = 237
         Me.lblダミー3NmFrom.Text = "test1"
         Me.lblダミー3NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -544,7 +544,7 @@ Partial Public Class mFrmMT0210
         Me.lbl特売NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl特売NmTo.Location = New System.Drawing.Point(559, 568)
         Me.lbl特売NmTo.Name = "lbl特売NmTo"
-        Me.lbl特売NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl特売NmTo.Size = New System.Drawing.Size(202, 28)
         Me.lbl特売NmTo.TabIndex = 238
         Me.lbl特売NmTo.Text = "test1"
         Me.lbl特売NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -560,7 +560,7 @@ Partial Public Class mFrmMT0210
         Me.lbl委託NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl委託NmTo.Location = New System.Drawing.Point(577, 578)
         Me.lbl委託NmTo.Name = "lbl委託NmTo"
-        Me.lbl委託NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl委託NmTo.Size = New System.Drawing.Size(202, 28)
         Me.lbl委託NmTo.TabIndex = 239
         Me.lbl委託NmTo.Text = "test1"
         Me.lbl委託NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -576,7 +576,7 @@ Partial Public Class mFrmMT0210
         Me.lbl移動先店舗NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl移動先店舗NmTo.Location = New System.Drawing.Point(559, 568)
         Me.lbl移動先店舗NmTo.Name = "lbl移動先店舗NmTo"
-        Me.lbl移動先店舗NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl移動先店舗NmTo.Size = New System.Drawing.Size(202, 28)
         Me.lbl移動先店舗NmTo.TabIndex = 240
         Me.lbl移動先店舗NmTo.Text = "test1"
         Me.lbl移動先店舗NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -592,7 +592,7 @@ Partial Public Class mFrmMT0210
         Me.lbl年月NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl年月NmTo.Location = New System.Drawing.Point(524, 569)
         Me.lbl年月NmTo.Name = "lbl年月NmTo"
-        Me.lbl年月NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl年月NmTo.Size = New System.Drawing.Size(202, 28)
         Me.lbl年月NmTo.TabIndex = 241
         Me.lbl年月NmTo.Text = "test1"
         Me.lbl年月NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -608,7 +608,7 @@ Partial Public Class mFrmMT0210
         Me.lbl伝票日付NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl伝票日付NmTo.Location = New System.Drawing.Point(515, 569)
         Me.lbl伝票日付NmTo.Name = "lbl伝票日付NmTo"
-        Me.lbl伝票日付NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl伝票日付NmTo.Size = New System.Drawing.Size(202, 28)
         Me.lbl伝票日付NmTo.TabIndex = 242
         Me.lbl伝票日付NmTo.Text = "test1"
         Me.lbl伝票日付NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -624,7 +624,7 @@ Partial Public Class mFrmMT0210
         Me.lbl入荷日付NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl入荷日付NmTo.Location = New System.Drawing.Point(515, 569)
         Me.lbl入荷日付NmTo.Name = "lbl入荷日付NmTo"
-        Me.lbl入荷日付NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl入荷日付NmTo.Size = New System.Drawing.Size(202, 28)
         Me.lbl入荷日付NmTo.TabIndex = 242
         Me.lbl入荷日付NmTo.Text = "test1"
         Me.lbl入荷日付NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -640,7 +640,7 @@ Partial Public Class mFrmMT0210
         Me.lbl発注日付NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lbl発注日付NmTo.Location = New System.Drawing.Point(515, 569)
         Me.lbl発注日付NmTo.Name = "lbl発注日付NmTo"
-        Me.lbl発注日付NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lbl発注日付NmTo.Size = New System.Drawing.Size(202, 28)
         Me.lbl発注日付NmTo.TabIndex = 242
         Me.lbl発注日付NmTo.Text = "test1"
         Me.lbl発注日付NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -656,7 +656,7 @@ Partial Public Class mFrmMT0210
         Me.lblダミー1NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblダミー1NmTo.Location = New System.Drawing.Point(515, 569)
         Me.lblダミー1NmTo.Name = "lblダミー1NmTo"
-        Me.lblダミー1NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lblダミー1NmTo.Size = New System.Drawing.Size(202, 28)
         Me.lblダミー1NmTo.TabIndex = 242
         Me.lblダミー1NmTo.Text = "test1"
         Me.lblダミー1NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -672,7 +672,7 @@ Partial Public Class mFrmMT0210
         Me.lblダミー2NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblダミー2NmTo.Location = New System.Drawing.Point(515, 569)
         Me.lblダミー2NmTo.Name = "lblダミー2NmTo"
-        Me.lblダミー2NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lblダミー2NmTo.Size = New System.Drawing.Size(202, 28)
         Me.lblダミー2NmTo.TabIndex = 242
         Me.lblダミー2NmTo.Text = "test1"
         Me.lblダミー2NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -688,7 +688,7 @@ Partial Public Class mFrmMT0210
         Me.lblダミー3NmTo.ForeColor = System.Drawing.SystemColors.ControlText
         Me.lblダミー3NmTo.Location = New System.Drawing.Point(515, 569)
         Me.lblダミー3NmTo.Name = "lblダミー3NmTo"
-        Me.lblダミー3NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+        Me.lblダミー3NmTo.Size = New System.Drawing.Size(202, 28)
         Me.lblダミー3NmTo.TabIndex = 242
         Me.lblダミー3NmTo.Text = "test1"
         Me.lblダミー3NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -701,7 +701,7 @@ Partial Public Class mFrmMT0210
         Me.lbl特売Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl特売Note.Location = New System.Drawing.Point(199, 573)
         Me.lbl特売Note.Name = "lbl特売Note"
-        Me.lbl特売Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl特売Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl特売Note.TabIndex = 243
         Me.lbl特売Note.Text = "note"
         Me.lbl特売Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -714,7 +714,7 @@ Partial Public Class mFrmMT0210
         Me.lbl委託Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl委託Note.Location = New System.Drawing.Point(254, 574)
         Me.lbl委託Note.Name = "lbl委託Note"
-        Me.lbl委託Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl委託Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl委託Note.TabIndex = 244
         Me.lbl委託Note.Text = "note"
         Me.lbl委託Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -727,7 +727,7 @@ Partial Public Class mFrmMT0210
         Me.lbl移動先店舗Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl移動先店舗Note.Location = New System.Drawing.Point(227, 572)
         Me.lbl移動先店舗Note.Name = "lbl移動先店舗Note"
-        Me.lbl移動先店舗Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl移動先店舗Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl移動先店舗Note.TabIndex = 245
         Me.lbl移動先店舗Note.Text = "note"
         Me.lbl移動先店舗Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -740,7 +740,7 @@ Partial Public Class mFrmMT0210
         Me.lbl年月Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl年月Note.Location = New System.Drawing.Point(245, 572)
         Me.lbl年月Note.Name = "lbl年月Note"
-        Me.lbl年月Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl年月Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl年月Note.TabIndex = 247
         Me.lbl年月Note.Text = "note"
         Me.lbl年月Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -753,7 +753,7 @@ Partial Public Class mFrmMT0210
         Me.lbl伝票日付Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl伝票日付Note.Location = New System.Drawing.Point(245, 577)
         Me.lbl伝票日付Note.Name = "lbl伝票日付Note"
-        Me.lbl伝票日付Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl伝票日付Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl伝票日付Note.TabIndex = 247
         Me.lbl伝票日付Note.Text = "note"
         Me.lbl伝票日付Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -766,7 +766,7 @@ Partial Public Class mFrmMT0210
         Me.lbl入荷日付Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl入荷日付Note.Location = New System.Drawing.Point(245, 577)
         Me.lbl入荷日付Note.Name = "lbl入荷日付Note"
-        Me.lbl入荷日付Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl入荷日付Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl入荷日付Note.TabIndex = 247
         Me.lbl入荷日付Note.Text = "note"
         Me.lbl入荷日付Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -779,7 +779,7 @@ Partial Public Class mFrmMT0210
         Me.lbl発注日付Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl発注日付Note.Location = New System.Drawing.Point(245, 577)
         Me.lbl発注日付Note.Name = "lbl発注日付Note"
-        Me.lbl発注日付Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lbl発注日付Note.Size = New System.Drawing.Size(730, 15)
         Me.lbl発注日付Note.TabIndex = 247
         Me.lbl発注日付Note.Text = "note"
         Me.lbl発注日付Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -792,7 +792,7 @@ Partial Public Class mFrmMT0210
         Me.lblダミー1Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblダミー1Note.Location = New System.Drawing.Point(245, 577)
         Me.lblダミー1Note.Name = "lblダミー1Note"
-        Me.lblダミー1Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lblダミー1Note.Size = New System.Drawing.Size(730, 15)
         Me.lblダミー1Note.TabIndex = 247
         Me.lblダミー1Note.Text = "note"
         Me.lblダミー1Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -805,7 +805,7 @@ Partial Public Class mFrmMT0210
         Me.lblダミー2Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblダミー2Note.Location = New System.Drawing.Point(245, 577)
         Me.lblダミー2Note.Name = "lblダミー2Note"
-        Me.lblダミー2Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lblダミー2Note.Size = New System.Drawing.Size(730, 15)
         Me.lblダミー2Note.TabIndex = 247
         Me.lblダミー2Note.Text = "note"
         Me.lblダミー2Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -818,7 +818,7 @@ Partial Public Class mFrmMT0210
         Me.lblダミー3Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblダミー3Note.Location = New System.Drawing.Point(245, 577)
         Me.lblダミー3Note.Name = "lblダミー3Note"
-        Me.lblダミー3Note.Size = New System.Drawing.Size(730, C_レジ番号)
+        Me.lblダミー3Note.Size = New System.Drawing.Size(730, 15)
         Me.lblダミー3Note.TabIndex = 247
         Me.lblダミー3Note.Text = "note"
         Me.lblダミー3Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -844,9 +844,9 @@ Partial Public Class mFrmMT0210
         '
         Me.rbn4_1.AutoSize = True
         Me.rbn4_1.Enabled = False
-        Me.rbn4_1.Location = New System.Drawing.Point(531, C_入荷日付)
+        Me.rbn4_1.Location = New System.Drawing.Point(531, 26)
         Me.rbn4_1.Name = "rbn4_1"
-        Me.rbn4_1.Size = New System.Drawing.Size(172, C_伝票日付)
+        Me.rbn4_1.Size = New System.Drawing.Size(172, 25)
         Me.rbn4_1.TabIndex = 204
         Me.rbn4_1.TabStop = True
         Me.rbn4_1.Text = "RadioButton4"
@@ -857,9 +857,9 @@ Partial Public Class mFrmMT0210
         '
         Me.rbn3_1.AutoSize = True
         Me.rbn3_1.Enabled = False
-        Me.rbn3_1.Location = New System.Drawing.Point(365, C_入荷日付)
+        Me.rbn3_1.Location = New System.Drawing.Point(365, 26)
         Me.rbn3_1.Name = "rbn3_1"
-        Me.rbn3_1.Size = New System.Drawing.Size(172, C_伝票日付)
+        Me.rbn3_1.Size = New System.Drawing.Size(172, 25)
         Me.rbn3_1.TabIndex = 203
         Me.rbn3_1.TabStop = True
         Me.rbn3_1.Text = "RadioButton3"
@@ -870,9 +870,9 @@ Partial Public Class mFrmMT0210
         '
         Me.rbn2_1.AutoSize = True
         Me.rbn2_1.Enabled = False
-        Me.rbn2_1.Location = New System.Drawing.Point(199, C_入荷日付)
+        Me.rbn2_1.Location = New System.Drawing.Point(199, 26)
         Me.rbn2_1.Name = "rbn2_1"
-        Me.rbn2_1.Size = New System.Drawing.Size(172, C_伝票日付)
+        Me.rbn2_1.Size = New System.Drawing.Size(172, 25)
         Me.rbn2_1.TabIndex = 202
         Me.rbn2_1.TabStop = True
         Me.rbn2_1.Text = "RadioButton2"

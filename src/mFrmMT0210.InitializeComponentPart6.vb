@@ -15,9 +15,9 @@ Partial Class mFrmMT0210
         '
         Me.rbn1_1.AutoSize = True
         Me.rbn1_1.Enabled = False
-        Me.rbn1_1.Location = New System.Drawing.Point(C_発注_T, C_入荷日付)
+        Me.rbn1_1.Location = New System.Drawing.Point(33, 26)
         Me.rbn1_1.Name = "rbn1_1"
-        Me.rbn1_1.Size = New System.Drawing.Size(172, C_伝票日付)
+        Me.rbn1_1.Size = New System.Drawing.Size(172, 25)
         Me.rbn1_1.TabIndex = 201
         Me.rbn1_1.TabStop = True
         Me.rbn1_1.Text = "RadioButton1"
@@ -44,9 +44,9 @@ Partial Class mFrmMT0210
         '
         Me.rbn4_2.AutoSize = True
         Me.rbn4_2.Enabled = False
-        Me.rbn4_2.Location = New System.Drawing.Point(531, C_入荷日付)
+        Me.rbn4_2.Location = New System.Drawing.Point(531, 26)
         Me.rbn4_2.Name = "rbn4_2"
-        Me.rbn4_2.Size = New System.Drawing.Size(172, C_伝票日付)
+        Me.rbn4_2.Size = New System.Drawing.Size(172, 25)
         Me.rbn4_2.TabIndex = 204
         Me.rbn4_2.TabStop = True
         Me.rbn4_2.Text = "RadioButton4"
@@ -57,9 +57,9 @@ Partial Class mFrmMT0210
         '
         Me.rbn3_2.AutoSize = True
         Me.rbn3_2.Enabled = False
-        Me.rbn3_2.Location = New System.Drawing.Point(365, C_入荷日付)
+        Me.rbn3_2.Location = New System.Drawing.Point(365, 26)
         Me.rbn3_2.Name = "rbn3_2"
-        Me.rbn3_2.Size = New System.Drawing.Size(172, C_伝票日付)
+        Me.rbn3_2.Size = New System.Drawing.Size(172, 25)
         Me.rbn3_2.TabIndex = 203
         Me.rbn3_2.TabStop = True
         Me.rbn3_2.Text = "RadioButton3"
@@ -70,9 +70,9 @@ Partial Class mFrmMT0210
         '
         Me.rbn2_2.AutoSize = True
         Me.rbn2_2.Enabled = False
-        Me.rbn2_2.Location = New System.Drawing.Point(199, C_入荷日付)
+        Me.rbn2_2.Location = New System.Drawing.Point(199, 26)
         Me.rbn2_2.Name = "rbn2_2"
-        Me.rbn2_2.Size = New System.Drawing.Size(172, C_伝票日付)
+        Me.rbn2_2.Size = New System.Drawing.Size(172, 25)
         Me.rbn2_2.TabIndex = 202
         Me.rbn2_2.TabStop = True
         Me.rbn2_2.Text = "RadioButton2"
@@ -83,9 +83,9 @@ Partial Class mFrmMT0210
         '
         Me.rbn1_2.AutoSize = True
         Me.rbn1_2.Enabled = False
-        Me.rbn1_2.Location = New System.Drawing.Point(C_発注_T, C_入荷日付)
+        Me.rbn1_2.Location = New System.Drawing.Point(33, 26)
         Me.rbn1_2.Name = "rbn1_2"
-        Me.rbn1_2.Size = New System.Drawing.Size(172, C_伝票日付)
+        Me.rbn1_2.Size = New System.Drawing.Size(172, 25)
         Me.rbn1_2.TabIndex = 201
         Me.rbn1_2.TabStop = True
         Me.rbn1_2.Text = "RadioButton1"
@@ -116,7 +116,7 @@ Partial Class mFrmMT0210
         Me.cbo移動先店舗From.IntegralHeight = False
         Me.cbo移動先店舗From.Location = New System.Drawing.Point(508, 240)
         Me.cbo移動先店舗From.Name = "cbo移動先店舗From"
-        Me.cbo移動先店舗From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo移動先店舗From.Size = New System.Drawing.Size(20, 28)
         Me.cbo移動先店舗From.TabIndex = 342
         Me.cbo移動先店舗From.Visible = False
         '
@@ -128,7 +128,7 @@ Partial Class mFrmMT0210
         Me.cbo特売From.IntegralHeight = False
         Me.cbo特売From.Location = New System.Drawing.Point(533, 220)
         Me.cbo特売From.Name = "cbo特売From"
-        Me.cbo特売From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo特売From.Size = New System.Drawing.Size(20, 28)
         Me.cbo特売From.TabIndex = 341
         Me.cbo特売From.Visible = False
         '
@@ -140,7 +140,7 @@ Partial Class mFrmMT0210
         Me.cboレジ番号From.IntegralHeight = False
         Me.cboレジ番号From.Location = New System.Drawing.Point(508, 220)
         Me.cboレジ番号From.Name = "cboレジ番号From"
-        Me.cboレジ番号From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cboレジ番号From.Size = New System.Drawing.Size(20, 28)
         Me.cboレジ番号From.TabIndex = 340
         Me.cboレジ番号From.Visible = False
         '
@@ -152,7 +152,7 @@ Partial Class mFrmMT0210
         Me.cbo顧客From.IntegralHeight = False
         Me.cbo顧客From.Location = New System.Drawing.Point(535, 204)
         Me.cbo顧客From.Name = "cbo顧客From"
-        Me.cbo顧客From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo顧客From.Size = New System.Drawing.Size(20, 28)
         Me.cbo顧客From.TabIndex = 339
         Me.cbo顧客From.Visible = False
         '
@@ -164,7 +164,7 @@ Partial Class mFrmMT0210
         Me.cbo担当From.IntegralHeight = False
         Me.cbo担当From.Location = New System.Drawing.Point(508, 205)
         Me.cbo担当From.Name = "cbo担当From"
-        Me.cbo担当From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo担当From.Size = New System.Drawing.Size(20, 28)
         Me.cbo担当From.TabIndex = 338
         Me.cbo担当From.Visible = False
         '
@@ -176,7 +176,7 @@ Partial Class mFrmMT0210
         Me.cbo商品From.IntegralHeight = False
         Me.cbo商品From.Location = New System.Drawing.Point(533, 187)
         Me.cbo商品From.Name = "cbo商品From"
-        Me.cbo商品From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo商品From.Size = New System.Drawing.Size(20, 28)
         Me.cbo商品From.TabIndex = 337
         Me.cbo商品From.Visible = False
         '
@@ -188,7 +188,7 @@ Partial Class mFrmMT0210
         Me.cboクラスFrom.IntegralHeight = False
         Me.cboクラスFrom.Location = New System.Drawing.Point(510, 187)
         Me.cboクラスFrom.Name = "cboクラスFrom"
-        Me.cboクラスFrom.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cboクラスFrom.Size = New System.Drawing.Size(20, 28)
         Me.cboクラスFrom.TabIndex = 336
         Me.cboクラスFrom.Visible = False
         '
@@ -200,8 +200,8 @@ Partial Class mFrmMT0210
         Me.cboメーカーFrom.IntegralHeight = False
         Me.cboメーカーFrom.Location = New System.Drawing.Point(533, 164)
         Me.cboメーカーFrom.Name = "cboメーカーFrom"
-        Me.cboメーカーFrom.Size = New System.Drawing.Size(20, C_ダミー1)
-        Me.cboメーカーFrom.TabIndex = C_Left_E
+        Me.cboメーカーFrom.Size = New System.Drawing.Size(20, 28)
+        Me.cboメーカーFrom.TabIndex = 335
         Me.cboメーカーFrom.Visible = False
         '
         'cbo仕入From
@@ -212,7 +212,7 @@ Partial Class mFrmMT0210
         Me.cbo仕入From.IntegralHeight = False
         Me.cbo仕入From.Location = New System.Drawing.Point(508, 164)
         Me.cbo仕入From.Name = "cbo仕入From"
-        Me.cbo仕入From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo仕入From.Size = New System.Drawing.Size(20, 28)
         Me.cbo仕入From.TabIndex = 334
         Me.cbo仕入From.Visible = False
         '
@@ -224,7 +224,7 @@ Partial Class mFrmMT0210
         Me.cbo部門From.IntegralHeight = False
         Me.cbo部門From.Location = New System.Drawing.Point(533, 139)
         Me.cbo部門From.Name = "cbo部門From"
-        Me.cbo部門From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo部門From.Size = New System.Drawing.Size(20, 28)
         Me.cbo部門From.TabIndex = 333
         Me.cbo部門From.Visible = False
         '
@@ -236,7 +236,7 @@ Partial Class mFrmMT0210
         Me.cbo分類From.IntegralHeight = False
         Me.cbo分類From.Location = New System.Drawing.Point(508, 139)
         Me.cbo分類From.Name = "cbo分類From"
-        Me.cbo分類From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo分類From.Size = New System.Drawing.Size(20, 28)
         Me.cbo分類From.TabIndex = 332
         Me.cbo分類From.Visible = False
         '
@@ -248,7 +248,7 @@ Partial Class mFrmMT0210
         Me.cbo大分類From.IntegralHeight = False
         Me.cbo大分類From.Location = New System.Drawing.Point(533, 116)
         Me.cbo大分類From.Name = "cbo大分類From"
-        Me.cbo大分類From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo大分類From.Size = New System.Drawing.Size(20, 28)
         Me.cbo大分類From.TabIndex = 331
         Me.cbo大分類From.Visible = False
         '
@@ -260,7 +260,7 @@ Partial Class mFrmMT0210
         Me.cbo店舗From.IntegralHeight = False
         Me.cbo店舗From.Location = New System.Drawing.Point(510, 116)
         Me.cbo店舗From.Name = "cbo店舗From"
-        Me.cbo店舗From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo店舗From.Size = New System.Drawing.Size(20, 28)
         Me.cbo店舗From.TabIndex = 330
         Me.cbo店舗From.Visible = False
         '
@@ -272,7 +272,7 @@ Partial Class mFrmMT0210
         Me.cbo年月From.IntegralHeight = False
         Me.cbo年月From.Location = New System.Drawing.Point(459, 285)
         Me.cbo年月From.Name = "cbo年月From"
-        Me.cbo年月From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo年月From.Size = New System.Drawing.Size(20, 28)
         Me.cbo年月From.TabIndex = 372
         Me.cbo年月From.Visible = False
         '
@@ -284,7 +284,7 @@ Partial Class mFrmMT0210
         Me.cboダミー3From.IntegralHeight = False
         Me.cboダミー3From.Location = New System.Drawing.Point(484, 265)
         Me.cboダミー3From.Name = "cboダミー3From"
-        Me.cboダミー3From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cboダミー3From.Size = New System.Drawing.Size(20, 28)
         Me.cboダミー3From.TabIndex = 371
         Me.cboダミー3From.Visible = False
         '
@@ -296,7 +296,7 @@ Partial Class mFrmMT0210
         Me.cboダミー2From.IntegralHeight = False
         Me.cboダミー2From.Location = New System.Drawing.Point(462, 258)
         Me.cboダミー2From.Name = "cboダミー2From"
-        Me.cboダミー2From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cboダミー2From.Size = New System.Drawing.Size(20, 28)
         Me.cboダミー2From.TabIndex = 370
         Me.cboダミー2From.Visible = False
         '
@@ -308,7 +308,7 @@ Partial Class mFrmMT0210
         Me.cboダミー1From.IntegralHeight = False
         Me.cboダミー1From.Location = New System.Drawing.Point(486, 247)
         Me.cboダミー1From.Name = "cboダミー1From"
-        Me.cboダミー1From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cboダミー1From.Size = New System.Drawing.Size(20, 28)
         Me.cboダミー1From.TabIndex = 369
         Me.cboダミー1From.Visible = False
         '
@@ -320,7 +320,7 @@ Partial Class mFrmMT0210
         Me.cbo発注日付From.IntegralHeight = False
         Me.cbo発注日付From.Location = New System.Drawing.Point(461, 240)
         Me.cbo発注日付From.Name = "cbo発注日付From"
-        Me.cbo発注日付From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo発注日付From.Size = New System.Drawing.Size(20, 28)
         Me.cbo発注日付From.TabIndex = 368
         Me.cbo発注日付From.Visible = False
         '
@@ -332,7 +332,7 @@ Partial Class mFrmMT0210
         Me.cbo入荷日付From.IntegralHeight = False
         Me.cbo入荷日付From.Location = New System.Drawing.Point(486, 222)
         Me.cbo入荷日付From.Name = "cbo入荷日付From"
-        Me.cbo入荷日付From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo入荷日付From.Size = New System.Drawing.Size(20, 28)
         Me.cbo入荷日付From.TabIndex = 367
         Me.cbo入荷日付From.Visible = False
         '
@@ -344,7 +344,7 @@ Partial Class mFrmMT0210
         Me.cbo伝票日付From.IntegralHeight = False
         Me.cbo伝票日付From.Location = New System.Drawing.Point(462, 224)
         Me.cbo伝票日付From.Name = "cbo伝票日付From"
-        Me.cbo伝票日付From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo伝票日付From.Size = New System.Drawing.Size(20, 28)
         Me.cbo伝票日付From.TabIndex = 366
         Me.cbo伝票日付From.Visible = False
         '
@@ -356,7 +356,7 @@ Partial Class mFrmMT0210
         Me.cbo委託From.IntegralHeight = False
         Me.cbo委託From.Location = New System.Drawing.Point(488, 204)
         Me.cbo委託From.Name = "cbo委託From"
-        Me.cbo委託From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo委託From.Size = New System.Drawing.Size(20, 28)
         Me.cbo委託From.TabIndex = 365
         Me.cbo委託From.Visible = False
         '
@@ -368,7 +368,7 @@ Partial Class mFrmMT0210
         Me.cbo伝票番号From.IntegralHeight = False
         Me.cbo伝票番号From.Location = New System.Drawing.Point(461, 205)
         Me.cbo伝票番号From.Name = "cbo伝票番号From"
-        Me.cbo伝票番号From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo伝票番号From.Size = New System.Drawing.Size(20, 28)
         Me.cbo伝票番号From.TabIndex = 364
         Me.cbo伝票番号From.Visible = False
         '
@@ -380,7 +380,7 @@ Partial Class mFrmMT0210
         Me.cbo振替区分From.IntegralHeight = False
         Me.cbo振替区分From.Location = New System.Drawing.Point(486, 187)
         Me.cbo振替区分From.Name = "cbo振替区分From"
-        Me.cbo振替区分From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo振替区分From.Size = New System.Drawing.Size(20, 28)
         Me.cbo振替区分From.TabIndex = 363
         Me.cbo振替区分From.Visible = False
         '
@@ -392,7 +392,7 @@ Partial Class mFrmMT0210
         Me.cbo区分From.IntegralHeight = False
         Me.cbo区分From.Location = New System.Drawing.Point(463, 187)
         Me.cbo区分From.Name = "cbo区分From"
-        Me.cbo区分From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo区分From.Size = New System.Drawing.Size(20, 28)
         Me.cbo区分From.TabIndex = 362
         Me.cbo区分From.Visible = False
         '
@@ -404,7 +404,7 @@ Partial Class mFrmMT0210
         Me.cbo端末番号From.IntegralHeight = False
         Me.cbo端末番号From.Location = New System.Drawing.Point(486, 164)
         Me.cbo端末番号From.Name = "cbo端末番号From"
-        Me.cbo端末番号From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo端末番号From.Size = New System.Drawing.Size(20, 28)
         Me.cbo端末番号From.TabIndex = 361
         Me.cbo端末番号From.Visible = False
         '
@@ -416,7 +416,7 @@ Partial Class mFrmMT0210
         Me.cbo棚番号From.IntegralHeight = False
         Me.cbo棚番号From.Location = New System.Drawing.Point(461, 164)
         Me.cbo棚番号From.Name = "cbo棚番号From"
-        Me.cbo棚番号From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo棚番号From.Size = New System.Drawing.Size(20, 28)
         Me.cbo棚番号From.TabIndex = 360
         Me.cbo棚番号From.Visible = False
         '
@@ -428,7 +428,7 @@ Partial Class mFrmMT0210
         Me.cbo酒級From.IntegralHeight = False
         Me.cbo酒級From.Location = New System.Drawing.Point(486, 139)
         Me.cbo酒級From.Name = "cbo酒級From"
-        Me.cbo酒級From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo酒級From.Size = New System.Drawing.Size(20, 28)
         Me.cbo酒級From.TabIndex = 359
         Me.cbo酒級From.Visible = False
         '
@@ -440,7 +440,7 @@ Partial Class mFrmMT0210
         Me.cbo客層From.IntegralHeight = False
         Me.cbo客層From.Location = New System.Drawing.Point(461, 139)
         Me.cbo客層From.Name = "cbo客層From"
-        Me.cbo客層From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo客層From.Size = New System.Drawing.Size(20, 28)
         Me.cbo客層From.TabIndex = 358
         Me.cbo客層From.Visible = False
         '
@@ -452,20 +452,20 @@ Partial Class mFrmMT0210
         Me.cbo時間From.IntegralHeight = False
         Me.cbo時間From.Location = New System.Drawing.Point(486, 115)
         Me.cbo時間From.Name = "cbo時間From"
-        Me.cbo時間From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo時間From.Size = New System.Drawing.Size(20, 28)
         Me.cbo時間From.TabIndex = 357
         Me.cbo時間From.Visible = False
         '
         'cbo日付From
         '
-        Me.cbo日付From.DropDownWidth = C_振替区分
+        Me.cbo日付From.DropDownWidth = 19
         Me.cbo日付From.Enabled = False
         Me.cbo日付From.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cbo日付From.FormattingEnabled = True
         Me.cbo日付From.IntegralHeight = False
         Me.cbo日付From.Location = New System.Drawing.Point(461, 115)
         Me.cbo日付From.Name = "cbo日付From"
-        Me.cbo日付From.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo日付From.Size = New System.Drawing.Size(20, 28)
         Me.cbo日付From.TabIndex = 356
         Me.cbo日付From.Visible = False
         '
@@ -475,9 +475,9 @@ Partial Class mFrmMT0210
         Me.cbo年月To.Font = New System.Drawing.Font("MS UI Gothic", 15.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.cbo年月To.FormattingEnabled = True
         Me.cbo年月To.IntegralHeight = False
-        Me.cbo年月To.Location = New System.Drawing.Point(506, C_Left_F)
+        Me.cbo年月To.Location = New System.Drawing.Point(506, 570)
         Me.cbo年月To.Name = "cbo年月To"
-        Me.cbo年月To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo年月To.Size = New System.Drawing.Size(20, 28)
         Me.cbo年月To.TabIndex = 389
         Me.cbo年月To.Visible = False
         '
@@ -489,7 +489,7 @@ Partial Class mFrmMT0210
         Me.cboダミー3To.IntegralHeight = False
         Me.cboダミー3To.Location = New System.Drawing.Point(531, 552)
         Me.cboダミー3To.Name = "cboダミー3To"
-        Me.cboダミー3To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cboダミー3To.Size = New System.Drawing.Size(20, 28)
         Me.cboダミー3To.TabIndex = 388
         Me.cboダミー3To.Visible = False
         '
@@ -501,8 +501,8 @@ Partial Class mFrmMT0210
         Me.cboダミー2To.IntegralHeight = False
         Me.cboダミー2To.Location = New System.Drawing.Point(507, 547)
         Me.cboダミー2To.Name = "cboダミー2To"
-        Me.cboダミー2To.Size = New System.Drawing.Size(20, C_ダミー1)
-        Me.cboダミー2To.TabIndex = C_Left_C
+        Me.cboダミー2To.Size = New System.Drawing.Size(20, 28)
+        Me.cboダミー2To.TabIndex = 387
         Me.cboダミー2To.Visible = False
         '
         'cboダミー1To
@@ -513,7 +513,7 @@ Partial Class mFrmMT0210
         Me.cboダミー1To.IntegralHeight = False
         Me.cboダミー1To.Location = New System.Drawing.Point(533, 534)
         Me.cboダミー1To.Name = "cboダミー1To"
-        Me.cboダミー1To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cboダミー1To.Size = New System.Drawing.Size(20, 28)
         Me.cboダミー1To.TabIndex = 386
         Me.cboダミー1To.Visible = False
         '
@@ -525,7 +525,7 @@ Partial Class mFrmMT0210
         Me.cbo発注日付To.IntegralHeight = False
         Me.cbo発注日付To.Location = New System.Drawing.Point(508, 527)
         Me.cbo発注日付To.Name = "cbo発注日付To"
-        Me.cbo発注日付To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo発注日付To.Size = New System.Drawing.Size(20, 28)
         Me.cbo発注日付To.TabIndex = 385
         Me.cbo発注日付To.Visible = False
         '
@@ -537,7 +537,7 @@ Partial Class mFrmMT0210
         Me.cbo入荷日付To.IntegralHeight = False
         Me.cbo入荷日付To.Location = New System.Drawing.Point(533, 509)
         Me.cbo入荷日付To.Name = "cbo入荷日付To"
-        Me.cbo入荷日付To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo入荷日付To.Size = New System.Drawing.Size(20, 28)
         Me.cbo入荷日付To.TabIndex = 384
         Me.cbo入荷日付To.Visible = False
         '
@@ -549,7 +549,7 @@ Partial Class mFrmMT0210
         Me.cbo伝票日付To.IntegralHeight = False
         Me.cbo伝票日付To.Location = New System.Drawing.Point(507, 509)
         Me.cbo伝票日付To.Name = "cbo伝票日付To"
-        Me.cbo伝票日付To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo伝票日付To.Size = New System.Drawing.Size(20, 28)
         Me.cbo伝票日付To.TabIndex = 383
         Me.cbo伝票日付To.Visible = False
         '
@@ -561,7 +561,7 @@ Partial Class mFrmMT0210
         Me.cbo委託To.IntegralHeight = False
         Me.cbo委託To.Location = New System.Drawing.Point(535, 491)
         Me.cbo委託To.Name = "cbo委託To"
-        Me.cbo委託To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo委託To.Size = New System.Drawing.Size(20, 28)
         Me.cbo委託To.TabIndex = 382
         Me.cbo委託To.Visible = False
         '
@@ -573,7 +573,7 @@ Partial Class mFrmMT0210
         Me.cbo伝票番号To.IntegralHeight = False
         Me.cbo伝票番号To.Location = New System.Drawing.Point(508, 492)
         Me.cbo伝票番号To.Name = "cbo伝票番号To"
-        Me.cbo伝票番号To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo伝票番号To.Size = New System.Drawing.Size(20, 28)
         Me.cbo伝票番号To.TabIndex = 381
         Me.cbo伝票番号To.Visible = False
         '
@@ -585,7 +585,7 @@ Partial Class mFrmMT0210
         Me.cbo振替区分To.IntegralHeight = False
         Me.cbo振替区分To.Location = New System.Drawing.Point(533, 474)
         Me.cbo振替区分To.Name = "cbo振替区分To"
-        Me.cbo振替区分To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo振替区分To.Size = New System.Drawing.Size(20, 28)
         Me.cbo振替区分To.TabIndex = 380
         Me.cbo振替区分To.Visible = False
         '
@@ -597,7 +597,7 @@ Partial Class mFrmMT0210
         Me.cbo区分To.IntegralHeight = False
         Me.cbo区分To.Location = New System.Drawing.Point(510, 474)
         Me.cbo区分To.Name = "cbo区分To"
-        Me.cbo区分To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo区分To.Size = New System.Drawing.Size(20, 28)
         Me.cbo区分To.TabIndex = 379
         Me.cbo区分To.Visible = False
         '
@@ -609,7 +609,7 @@ Partial Class mFrmMT0210
         Me.cbo端末番号To.IntegralHeight = False
         Me.cbo端末番号To.Location = New System.Drawing.Point(533, 451)
         Me.cbo端末番号To.Name = "cbo端末番号To"
-        Me.cbo端末番号To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo端末番号To.Size = New System.Drawing.Size(20, 28)
         Me.cbo端末番号To.TabIndex = 378
         Me.cbo端末番号To.Visible = False
         '
@@ -621,7 +621,7 @@ Partial Class mFrmMT0210
         Me.cbo棚番号To.IntegralHeight = False
         Me.cbo棚番号To.Location = New System.Drawing.Point(508, 451)
         Me.cbo棚番号To.Name = "cbo棚番号To"
-        Me.cbo棚番号To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo棚番号To.Size = New System.Drawing.Size(20, 28)
         Me.cbo棚番号To.TabIndex = 377
         Me.cbo棚番号To.Visible = False
         '
@@ -633,7 +633,7 @@ Partial Class mFrmMT0210
         Me.cbo酒級To.IntegralHeight = False
         Me.cbo酒級To.Location = New System.Drawing.Point(533, 426)
         Me.cbo酒級To.Name = "cbo酒級To"
-        Me.cbo酒級To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo酒級To.Size = New System.Drawing.Size(20, 28)
         Me.cbo酒級To.TabIndex = 376
         Me.cbo酒級To.Visible = False
         '
@@ -645,7 +645,7 @@ Partial Class mFrmMT0210
         Me.cbo客層To.IntegralHeight = False
         Me.cbo客層To.Location = New System.Drawing.Point(508, 426)
         Me.cbo客層To.Name = "cbo客層To"
-        Me.cbo客層To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo客層To.Size = New System.Drawing.Size(20, 28)
         Me.cbo客層To.TabIndex = 375
         Me.cbo客層To.Visible = False
         '
@@ -657,7 +657,7 @@ Partial Class mFrmMT0210
         Me.cbo時間To.IntegralHeight = False
         Me.cbo時間To.Location = New System.Drawing.Point(533, 403)
         Me.cbo時間To.Name = "cbo時間To"
-        Me.cbo時間To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo時間To.Size = New System.Drawing.Size(20, 28)
         Me.cbo時間To.TabIndex = 374
         Me.cbo時間To.Visible = False
         '
@@ -669,8 +669,8 @@ Partial Class mFrmMT0210
         Me.cbo日付To.IntegralHeight = False
         Me.cbo日付To.Location = New System.Drawing.Point(510, 403)
         Me.cbo日付To.Name = "cbo日付To"
-        Me.cbo日付To.Size = New System.Drawing.Size(20, C_ダミー1)
-        Me.cbo日付To.TabIndex = C_ComboBoxX_From
+        Me.cbo日付To.Size = New System.Drawing.Size(20, 28)
+        Me.cbo日付To.TabIndex = 373
         Me.cbo日付To.Visible = False
         '
         'cbo移動先店舗To
@@ -681,8 +681,8 @@ Partial Class mFrmMT0210
         Me.cbo移動先店舗To.IntegralHeight = False
         Me.cbo移動先店舗To.Location = New System.Drawing.Point(461, 551)
         Me.cbo移動先店舗To.Name = "cbo移動先店舗To"
-        Me.cbo移動先店舗To.Size = New System.Drawing.Size(20, C_ダミー1)
-        Me.cbo移動先店舗To.TabIndex = C_Left_B
+        Me.cbo移動先店舗To.Size = New System.Drawing.Size(20, 28)
+        Me.cbo移動先店舗To.TabIndex = 355
         Me.cbo移動先店舗To.Visible = False
         '
         'cbo特売To
@@ -693,7 +693,7 @@ Partial Class mFrmMT0210
         Me.cbo特売To.IntegralHeight = False
         Me.cbo特売To.Location = New System.Drawing.Point(487, 526)
         Me.cbo特売To.Name = "cbo特売To"
-        Me.cbo特売To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo特売To.Size = New System.Drawing.Size(20, 28)
         Me.cbo特売To.TabIndex = 354
         Me.cbo特売To.Visible = False
         '
@@ -705,7 +705,7 @@ Partial Class mFrmMT0210
         Me.cboレジ番号To.IntegralHeight = False
         Me.cboレジ番号To.Location = New System.Drawing.Point(461, 526)
         Me.cboレジ番号To.Name = "cboレジ番号To"
-        Me.cboレジ番号To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cboレジ番号To.Size = New System.Drawing.Size(20, 28)
         Me.cboレジ番号To.TabIndex = 353
         Me.cboレジ番号To.Visible = False
         '
@@ -717,7 +717,7 @@ Partial Class mFrmMT0210
         Me.cbo顧客To.IntegralHeight = False
         Me.cbo顧客To.Location = New System.Drawing.Point(487, 500)
         Me.cbo顧客To.Name = "cbo顧客To"
-        Me.cbo顧客To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo顧客To.Size = New System.Drawing.Size(20, 28)
         Me.cbo顧客To.TabIndex = 352
         Me.cbo顧客To.Visible = False
         '
@@ -729,7 +729,7 @@ Partial Class mFrmMT0210
         Me.cbo担当To.IntegralHeight = False
         Me.cbo担当To.Location = New System.Drawing.Point(461, 500)
         Me.cbo担当To.Name = "cbo担当To"
-        Me.cbo担当To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo担当To.Size = New System.Drawing.Size(20, 28)
         Me.cbo担当To.TabIndex = 351
         Me.cbo担当To.Visible = False
         '
@@ -741,7 +741,7 @@ Partial Class mFrmMT0210
         Me.cbo商品To.IntegralHeight = False
         Me.cbo商品To.Location = New System.Drawing.Point(487, 477)
         Me.cbo商品To.Name = "cbo商品To"
-        Me.cbo商品To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo商品To.Size = New System.Drawing.Size(20, 28)
         Me.cbo商品To.TabIndex = 350
         Me.cbo商品To.Visible = False
         '
@@ -753,7 +753,7 @@ Partial Class mFrmMT0210
         Me.cboクラスTo.IntegralHeight = False
         Me.cboクラスTo.Location = New System.Drawing.Point(462, 477)
         Me.cboクラスTo.Name = "cboクラスTo"
-        Me.cboクラスTo.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cboクラスTo.Size = New System.Drawing.Size(20, 28)
         Me.cboクラスTo.TabIndex = 349
         Me.cboクラスTo.Visible = False
         '
@@ -765,7 +765,7 @@ Partial Class mFrmMT0210
         Me.cboメーカーTo.IntegralHeight = False
         Me.cboメーカーTo.Location = New System.Drawing.Point(487, 456)
         Me.cboメーカーTo.Name = "cboメーカーTo"
-        Me.cboメーカーTo.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cboメーカーTo.Size = New System.Drawing.Size(20, 28)
         Me.cboメーカーTo.TabIndex = 348
         Me.cboメーカーTo.Visible = False
         '
@@ -777,7 +777,7 @@ Partial Class mFrmMT0210
         Me.cbo仕入To.IntegralHeight = False
         Me.cbo仕入To.Location = New System.Drawing.Point(461, 456)
         Me.cbo仕入To.Name = "cbo仕入To"
-        Me.cbo仕入To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo仕入To.Size = New System.Drawing.Size(20, 28)
         Me.cbo仕入To.TabIndex = 347
         Me.cbo仕入To.Visible = False
         '
@@ -789,7 +789,7 @@ Partial Class mFrmMT0210
         Me.cbo部門To.IntegralHeight = False
         Me.cbo部門To.Location = New System.Drawing.Point(486, 437)
         Me.cbo部門To.Name = "cbo部門To"
-        Me.cbo部門To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo部門To.Size = New System.Drawing.Size(20, 28)
         Me.cbo部門To.TabIndex = 346
         Me.cbo部門To.Visible = False
         '
@@ -801,7 +801,7 @@ Partial Class mFrmMT0210
         Me.cbo分類To.IntegralHeight = False
         Me.cbo分類To.Location = New System.Drawing.Point(462, 437)
         Me.cbo分類To.Name = "cbo分類To"
-        Me.cbo分類To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo分類To.Size = New System.Drawing.Size(20, 28)
         Me.cbo分類To.TabIndex = 345
         Me.cbo分類To.Visible = False
         '
@@ -813,7 +813,7 @@ Partial Class mFrmMT0210
         Me.cbo大分類To.IntegralHeight = False
         Me.cbo大分類To.Location = New System.Drawing.Point(486, 412)
         Me.cbo大分類To.Name = "cbo大分類To"
-        Me.cbo大分類To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo大分類To.Size = New System.Drawing.Size(20, 28)
         Me.cbo大分類To.TabIndex = 344
         Me.cbo大分類To.Visible = False
         '
@@ -825,7 +825,7 @@ Partial Class mFrmMT0210
         Me.cbo店舗To.IntegralHeight = False
         Me.cbo店舗To.Location = New System.Drawing.Point(462, 412)
         Me.cbo店舗To.Name = "cbo店舗To"
-        Me.cbo店舗To.Size = New System.Drawing.Size(20, C_ダミー1)
+        Me.cbo店舗To.Size = New System.Drawing.Size(20, 28)
         Me.cbo店舗To.TabIndex = 343
         Me.cbo店舗To.Visible = False
         '

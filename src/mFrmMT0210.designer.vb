@@ -301,9 +301,9 @@ Partial Class mFrmMT0210
         Me.lbl時間.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl時間.Enabled = False
         Me.lbl時間.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl時間.Location = New System.Drawing.Point(C_顧客, 146)
+        Me.lbl時間.Location = New System.Drawing.Point(12, 146)
         Me.lbl時間.Name = "lbl時間"
-        Me.lbl時間.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl時間.Size = New System.Drawing.Size(150, 28)
         Me.lbl時間.TabIndex = 0
         Me.lbl時間.Text = "時間:"
         Me.lbl時間.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -315,9 +315,9 @@ Partial Class mFrmMT0210
         Me.lbl店舗.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl店舗.Enabled = False
         Me.lbl店舗.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl店舗.Location = New System.Drawing.Point(C_顧客, 187)
+        Me.lbl店舗.Location = New System.Drawing.Point(12, 187)
         Me.lbl店舗.Name = "lbl店舗"
-        Me.lbl店舗.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl店舗.Size = New System.Drawing.Size(150, 28)
         Me.lbl店舗.TabIndex = 0
         Me.lbl店舗.Text = "店舗:"
         Me.lbl店舗.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -329,9 +329,9 @@ Partial Class mFrmMT0210
         Me.lbl大分類.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl大分類.Enabled = False
         Me.lbl大分類.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl大分類.Location = New System.Drawing.Point(C_顧客, 234)
+        Me.lbl大分類.Location = New System.Drawing.Point(12, 234)
         Me.lbl大分類.Name = "lbl大分類"
-        Me.lbl大分類.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl大分類.Size = New System.Drawing.Size(150, 28)
         Me.lbl大分類.TabIndex = 0
         Me.lbl大分類.Text = "大分類:"
         Me.lbl大分類.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -343,9 +343,9 @@ Partial Class mFrmMT0210
         Me.lbl分類.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl分類.Enabled = False
         Me.lbl分類.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl分類.Location = New System.Drawing.Point(C_顧客, 279)
+        Me.lbl分類.Location = New System.Drawing.Point(12, 279)
         Me.lbl分類.Name = "lbl分類"
-        Me.lbl分類.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl分類.Size = New System.Drawing.Size(150, 28)
         Me.lbl分類.TabIndex = 0
         Me.lbl分類.Text = "分類:"
         Me.lbl分類.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -366,7 +366,7 @@ Partial Class mFrmMT0210
         Me.lblMemo1.ForeColor = System.Drawing.Color.Blue
         Me.lblMemo1.Location = New System.Drawing.Point(8, 592)
         Me.lblMemo1.Name = "lblMemo1"
-        Me.lblMemo1.Size = New System.Drawing.Size(996, C_年月)
+        Me.lblMemo1.Size = New System.Drawing.Size(996, 24)
         Me.lblMemo1.TabIndex = 0
         Me.lblMemo1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -384,7 +384,7 @@ Partial Class mFrmMT0210
         Me.lbl処理区分.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl処理区分.Location = New System.Drawing.Point(4, 60)
         Me.lbl処理区分.Name = "lbl処理区分"
-        Me.lbl処理区分.Size = New System.Drawing.Size(253, C_ダミー1)
+        Me.lbl処理区分.Size = New System.Drawing.Size(253, 28)
         Me.lbl処理区分.TabIndex = 0
         Me.lbl処理区分.TextAlign = System.Drawing.ContentAlignment.BottomLeft
         '
@@ -411,7 +411,7 @@ Partial Class mFrmMT0210
         Me.txt分類From.NnsOnlyChar = ""
         Me.txt分類From.NnsSelAll = True
         Me.txt分類From.Nnsﾏｲﾅｽ = False
-        Me.txt分類From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt分類From.Size = New System.Drawing.Size(183, 28)
         Me.txt分類From.TabIndex = 6
         Me.txt分類From.Tag = "9"
         Me.txt分類From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -440,7 +440,7 @@ Partial Class mFrmMT0210
         Me.txt大分類From.NnsOnlyChar = ""
         Me.txt大分類From.NnsSelAll = True
         Me.txt大分類From.Nnsﾏｲﾅｽ = False
-        Me.txt大分類From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt大分類From.Size = New System.Drawing.Size(183, 28)
         Me.txt大分類From.TabIndex = 5
         Me.txt大分類From.Tag = "7"
         Me.txt大分類From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -469,7 +469,7 @@ Partial Class mFrmMT0210
         Me.txt店舗From.NnsOnlyChar = ""
         Me.txt店舗From.NnsSelAll = True
         Me.txt店舗From.Nnsﾏｲﾅｽ = False
-        Me.txt店舗From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt店舗From.Size = New System.Drawing.Size(183, 28)
         Me.txt店舗From.TabIndex = 4
         Me.txt店舗From.Tag = "5"
         Me.txt店舗From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -499,7 +499,7 @@ Partial Class mFrmMT0210
         Me.txt時間From.NnsOnlyChar = ""
         Me.txt時間From.NnsSelAll = True
         Me.txt時間From.Nnsﾏｲﾅｽ = False
-        Me.txt時間From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt時間From.Size = New System.Drawing.Size(183, 28)
         Me.txt時間From.TabIndex = 3
         Me.txt時間From.Tag = "3"
         Me.txt時間From.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -511,9 +511,9 @@ Partial Class mFrmMT0210
         Me.lbl部門.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl部門.Enabled = False
         Me.lbl部門.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl部門.Location = New System.Drawing.Point(C_顧客, 332)
+        Me.lbl部門.Location = New System.Drawing.Point(12, 332)
         Me.lbl部門.Name = "lbl部門"
-        Me.lbl部門.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl部門.Size = New System.Drawing.Size(150, 28)
         Me.lbl部門.TabIndex = 8
         Me.lbl部門.Text = "部門:"
         Me.lbl部門.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -542,7 +542,7 @@ Partial Class mFrmMT0210
         Me.txt部門From.NnsOnlyChar = ""
         Me.txt部門From.NnsSelAll = True
         Me.txt部門From.Nnsﾏｲﾅｽ = False
-        Me.txt部門From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt部門From.Size = New System.Drawing.Size(183, 28)
         Me.txt部門From.TabIndex = 7
         Me.txt部門From.Tag = "11"
         Me.txt部門From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -572,7 +572,7 @@ Partial Class mFrmMT0210
         Me.txt日付From.NnsOnlyChar = ""
         Me.txt日付From.NnsSelAll = True
         Me.txt日付From.Nnsﾏｲﾅｽ = False
-        Me.txt日付From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt日付From.Size = New System.Drawing.Size(183, 28)
         Me.txt日付From.TabIndex = 2
         Me.txt日付From.Tag = "1"
         Me.txt日付From.Text = "12345678901234"
@@ -585,9 +585,9 @@ Partial Class mFrmMT0210
         Me.lbl日付.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl日付.Enabled = False
         Me.lbl日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl日付.Location = New System.Drawing.Point(C_顧客, 102)
+        Me.lbl日付.Location = New System.Drawing.Point(12, 102)
         Me.lbl日付.Name = "lbl日付"
-        Me.lbl日付.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl日付.Size = New System.Drawing.Size(150, 28)
         Me.lbl日付.TabIndex = 56
         Me.lbl日付.Text = "日付:"
         Me.lbl日付.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -599,9 +599,9 @@ Partial Class mFrmMT0210
         Me.lbl仕入.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl仕入.Enabled = False
         Me.lbl仕入.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl仕入.Location = New System.Drawing.Point(C_顧客, 370)
+        Me.lbl仕入.Location = New System.Drawing.Point(12, 370)
         Me.lbl仕入.Name = "lbl仕入"
-        Me.lbl仕入.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl仕入.Size = New System.Drawing.Size(150, 28)
         Me.lbl仕入.TabIndex = 59
         Me.lbl仕入.Text = "仕入:"
         Me.lbl仕入.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -613,9 +613,9 @@ Partial Class mFrmMT0210
         Me.lblメーカー.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblメーカー.Enabled = False
         Me.lblメーカー.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblメーカー.Location = New System.Drawing.Point(C_顧客, 420)
+        Me.lblメーカー.Location = New System.Drawing.Point(12, 420)
         Me.lblメーカー.Name = "lblメーカー"
-        Me.lblメーカー.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lblメーカー.Size = New System.Drawing.Size(150, 28)
         Me.lblメーカー.TabIndex = 60
         Me.lblメーカー.Text = "メーカー:"
         Me.lblメーカー.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -627,9 +627,9 @@ Partial Class mFrmMT0210
         Me.lblクラス.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lblクラス.Enabled = False
         Me.lblクラス.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lblクラス.Location = New System.Drawing.Point(C_顧客, 469)
+        Me.lblクラス.Location = New System.Drawing.Point(12, 469)
         Me.lblクラス.Name = "lblクラス"
-        Me.lblクラス.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lblクラス.Size = New System.Drawing.Size(150, 28)
         Me.lblクラス.TabIndex = 61
         Me.lblクラス.Text = "クラス:"
         Me.lblクラス.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -641,9 +641,9 @@ Partial Class mFrmMT0210
         Me.lbl商品.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.lbl商品.Enabled = False
         Me.lbl商品.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.lbl商品.Location = New System.Drawing.Point(C_顧客, 516)
+        Me.lbl商品.Location = New System.Drawing.Point(12, 516)
         Me.lbl商品.Name = "lbl商品"
-        Me.lbl商品.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl商品.Size = New System.Drawing.Size(150, 28)
         Me.lbl商品.TabIndex = 62
         Me.lbl商品.Text = "商品:"
         Me.lbl商品.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -657,7 +657,7 @@ Partial Class mFrmMT0210
         Me.lbl担当.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl担当.Location = New System.Drawing.Point(58, 576)
         Me.lbl担当.Name = "lbl担当"
-        Me.lbl担当.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl担当.Size = New System.Drawing.Size(150, 28)
         Me.lbl担当.TabIndex = 63
         Me.lbl担当.Text = "担当:"
         Me.lbl担当.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -671,7 +671,7 @@ Partial Class mFrmMT0210
         Me.lbl顧客.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl顧客.Location = New System.Drawing.Point(58, 576)
         Me.lbl顧客.Name = "lbl顧客"
-        Me.lbl顧客.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl顧客.Size = New System.Drawing.Size(150, 28)
         Me.lbl顧客.TabIndex = 64
         Me.lbl顧客.Text = "顧客:"
         Me.lbl顧客.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -685,7 +685,7 @@ Partial Class mFrmMT0210
         Me.lbl客層.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl客層.Location = New System.Drawing.Point(58, 576)
         Me.lbl客層.Name = "lbl客層"
-        Me.lbl客層.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl客層.Size = New System.Drawing.Size(150, 28)
         Me.lbl客層.TabIndex = 65
         Me.lbl客層.Text = "客層:"
         Me.lbl客層.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -699,7 +699,7 @@ Partial Class mFrmMT0210
         Me.lbl酒級.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl酒級.Location = New System.Drawing.Point(58, 576)
         Me.lbl酒級.Name = "lbl酒級"
-        Me.lbl酒級.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl酒級.Size = New System.Drawing.Size(150, 28)
         Me.lbl酒級.TabIndex = 66
         Me.lbl酒級.Text = "酒級:"
         Me.lbl酒級.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -713,7 +713,7 @@ Partial Class mFrmMT0210
         Me.lbl棚番号.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl棚番号.Location = New System.Drawing.Point(58, 576)
         Me.lbl棚番号.Name = "lbl棚番号"
-        Me.lbl棚番号.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl棚番号.Size = New System.Drawing.Size(150, 28)
         Me.lbl棚番号.TabIndex = 68
         Me.lbl棚番号.Text = "棚番号:"
         Me.lbl棚番号.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -727,7 +727,7 @@ Partial Class mFrmMT0210
         Me.lbl端末番号.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl端末番号.Location = New System.Drawing.Point(58, 576)
         Me.lbl端末番号.Name = "lbl端末番号"
-        Me.lbl端末番号.Size = New System.Drawing.Size(150, C_ダミー1)
+        Me.lbl端末番号.Size = New System.Drawing.Size(150, 28)
         Me.lbl端末番号.TabIndex = 69
         Me.lbl端末番号.Text = "端末番号:"
         Me.lbl端末番号.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -756,7 +756,7 @@ Partial Class mFrmMT0210
         Me.txt仕入From.NnsOnlyChar = ""
         Me.txt仕入From.NnsSelAll = True
         Me.txt仕入From.Nnsﾏｲﾅｽ = False
-        Me.txt仕入From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt仕入From.Size = New System.Drawing.Size(183, 28)
         Me.txt仕入From.TabIndex = 70
         Me.txt仕入From.Tag = "13"
         Me.txt仕入From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -785,7 +785,7 @@ Partial Class mFrmMT0210
         Me.txtメーカーFrom.NnsOnlyChar = ""
         Me.txtメーカーFrom.NnsSelAll = True
         Me.txtメーカーFrom.Nnsﾏｲﾅｽ = False
-        Me.txtメーカーFrom.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txtメーカーFrom.Size = New System.Drawing.Size(183, 28)
         Me.txtメーカーFrom.TabIndex = 71
         Me.txtメーカーFrom.Tag = "15"
         Me.txtメーカーFrom.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -814,7 +814,7 @@ Partial Class mFrmMT0210
         Me.txtクラスFrom.NnsOnlyChar = ""
         Me.txtクラスFrom.NnsSelAll = True
         Me.txtクラスFrom.Nnsﾏｲﾅｽ = False
-        Me.txtクラスFrom.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txtクラスFrom.Size = New System.Drawing.Size(183, 28)
         Me.txtクラスFrom.TabIndex = 72
         Me.txtクラスFrom.Tag = "17"
         Me.txtクラスFrom.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -843,7 +843,7 @@ Partial Class mFrmMT0210
         Me.txt商品From.NnsOnlyChar = ""
         Me.txt商品From.NnsSelAll = True
         Me.txt商品From.Nnsﾏｲﾅｽ = False
-        Me.txt商品From.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt商品From.Size = New System.Drawing.Size(183, 28)
         Me.txt商品From.TabIndex = 73
         Me.txt商品From.Tag = "19"
         Me.txt商品From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -872,7 +872,7 @@ Partial Class mFrmMT0210
         Me.txt商品To.NnsOnlyChar = ""
         Me.txt商品To.NnsSelAll = True
         Me.txt商品To.Nnsﾏｲﾅｽ = False
-        Me.txt商品To.Size = New System.Drawing.Size(183, C_ダミー1)
+        Me.txt商品To.Size = New System.Drawing.Size(183, 28)
         Me.txt商品To.TabIndex = 83
         Me.txt商品To.Tag = "20"
         Me.txt商品To.TextAlign = System.Windows.Forms.HorizontalAlignment.Right

@@ -13,28 +13,6 @@ Partial Public Class mFrmMT0210
 
   End Sub
 
-  Private Const C_担当 As Integer = 11
-  Private Const C_顧客 As Integer = 12
-  Private Const C_レジ番号 As Integer = 15
-  Private Const C_振替区分 As Integer = 19
-  Private Const C_年月 As Integer = 24
-  Private Const C_伝票日付 As Integer = 25
-  Private Const C_入荷日付 As Integer = 26
-  Private Const C_発注日付 As Integer = 27
-  Private Const C_ダミー1 As Integer = 28
-  Private Const C_ダミー3 As Integer = 30
-  Private Const C_発注_T As Integer = 33
-  Private Const C_Left_F As Integer = 570
-  Private Const C_CalendarX_From As Integer = 577
-  Private Const C_CalendarWidth As Integer = 136
-  Private Const C_CalendarHeight As Integer = 145
-  Private Const C_Left_A As Integer = 152
-  Private Const C_ComboBoxWidth As Integer = 200
-  Private Const C_Left_E As Integer = 335
-  Private Const C_Left_B As Integer = 355
-  Private Const C_ComboBoxX_From As Integer = 373
-  Private Const C_Left_C As Integer = 387
-
   Friend WithEvents lbl時間 As System.Windows.Forms.Label
   Friend WithEvents lbl店舗 As System.Windows.Forms.Label
   Friend WithEvents lbl大分類 As System.Windows.Forms.Label
@@ -332,7 +310,7 @@ Partial Public Class mFrmMT0210
     Me.lbl棚番号NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl棚番号NmFrom.Location = New System.Drawing.Point(203, 576)
     Me.lbl棚番号NmFrom.Name = "lbl棚番号NmFrom"
-    Me.lbl棚番号NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl棚番号NmFrom.Size = New System.Drawing.Size(202, 28)
     Me.lbl棚番号NmFrom.TabIndex = 183
     Me.lbl棚番号NmFrom.Text = "test1"
     Me.lbl棚番号NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -348,7 +326,7 @@ Partial Public Class mFrmMT0210
     Me.lblレジ番号NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lblレジ番号NmFrom.Location = New System.Drawing.Point(203, 576)
     Me.lblレジ番号NmFrom.Name = "lblレジ番号NmFrom"
-    Me.lblレジ番号NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lblレジ番号NmFrom.Size = New System.Drawing.Size(202, 28)
     Me.lblレジ番号NmFrom.TabIndex = 182
     Me.lblレジ番号NmFrom.Text = "test1"
     Me.lblレジ番号NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -364,7 +342,7 @@ Partial Public Class mFrmMT0210
     Me.lbl酒級NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl酒級NmFrom.Location = New System.Drawing.Point(203, 576)
     Me.lbl酒級NmFrom.Name = "lbl酒級NmFrom"
-    Me.lbl酒級NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl酒級NmFrom.Size = New System.Drawing.Size(202, 28)
     Me.lbl酒級NmFrom.TabIndex = 181
     Me.lbl酒級NmFrom.Text = "test1"
     Me.lbl酒級NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -380,7 +358,7 @@ Partial Public Class mFrmMT0210
     Me.lbl客層NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl客層NmFrom.Location = New System.Drawing.Point(203, 576)
     Me.lbl客層NmFrom.Name = "lbl客層NmFrom"
-    Me.lbl客層NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl客層NmFrom.Size = New System.Drawing.Size(202, 28)
     Me.lbl客層NmFrom.TabIndex = 180
     Me.lbl客層NmFrom.Text = "test1"
     Me.lbl客層NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -396,7 +374,7 @@ Partial Public Class mFrmMT0210
     Me.lbl顧客NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl顧客NmFrom.Location = New System.Drawing.Point(203, 576)
     Me.lbl顧客NmFrom.Name = "lbl顧客NmFrom"
-    Me.lbl顧客NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl顧客NmFrom.Size = New System.Drawing.Size(202, 28)
     Me.lbl顧客NmFrom.TabIndex = 179
     Me.lbl顧客NmFrom.Text = "test1"
     Me.lbl顧客NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -412,7 +390,7 @@ Partial Public Class mFrmMT0210
     Me.lbl担当NmFrom.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl担当NmFrom.Location = New System.Drawing.Point(203, 576)
     Me.lbl担当NmFrom.Name = "lbl担当NmFrom"
-    Me.lbl担当NmFrom.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl担当NmFrom.Size = New System.Drawing.Size(202, 28)
     Me.lbl担当NmFrom.TabIndex = 178
     Me.lbl担当NmFrom.Text = "test1"
     Me.lbl担当NmFrom.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -428,7 +406,7 @@ Partial Public Class mFrmMT0210
     Me.lbl伝票番号NmTo.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl伝票番号NmTo.Location = New System.Drawing.Point(738, 576)
     Me.lbl伝票番号NmTo.Name = "lbl伝票番号NmTo"
-    Me.lbl伝票番号NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl伝票番号NmTo.Size = New System.Drawing.Size(202, 28)
     Me.lbl伝票番号NmTo.TabIndex = 197
     Me.lbl伝票番号NmTo.Text = "test1"
     Me.lbl伝票番号NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -444,7 +422,7 @@ Partial Public Class mFrmMT0210
     Me.lbl振替区分NmTo.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl振替区分NmTo.Location = New System.Drawing.Point(738, 576)
     Me.lbl振替区分NmTo.Name = "lbl振替区分NmTo"
-    Me.lbl振替区分NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl振替区分NmTo.Size = New System.Drawing.Size(202, 28)
     Me.lbl振替区分NmTo.TabIndex = 196
     Me.lbl振替区分NmTo.Text = "test1"
     Me.lbl振替区分NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -460,7 +438,7 @@ Partial Public Class mFrmMT0210
     Me.lbl区分NmTo.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl区分NmTo.Location = New System.Drawing.Point(738, 576)
     Me.lbl区分NmTo.Name = "lbl区分NmTo"
-    Me.lbl区分NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl区分NmTo.Size = New System.Drawing.Size(202, 28)
     Me.lbl区分NmTo.TabIndex = 195
     Me.lbl区分NmTo.Text = "test1"
     Me.lbl区分NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -476,7 +454,7 @@ Partial Public Class mFrmMT0210
     Me.lbl端末番号NmTo.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl端末番号NmTo.Location = New System.Drawing.Point(738, 576)
     Me.lbl端末番号NmTo.Name = "lbl端末番号NmTo"
-    Me.lbl端末番号NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl端末番号NmTo.Size = New System.Drawing.Size(202, 28)
     Me.lbl端末番号NmTo.TabIndex = 194
     Me.lbl端末番号NmTo.Text = "test1"
     Me.lbl端末番号NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -492,7 +470,7 @@ Partial Public Class mFrmMT0210
     Me.lbl棚番号NmTo.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl棚番号NmTo.Location = New System.Drawing.Point(738, 576)
     Me.lbl棚番号NmTo.Name = "lbl棚番号NmTo"
-    Me.lbl棚番号NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl棚番号NmTo.Size = New System.Drawing.Size(202, 28)
     Me.lbl棚番号NmTo.TabIndex = 193
     Me.lbl棚番号NmTo.Text = "test1"
     Me.lbl棚番号NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -508,7 +486,7 @@ Partial Public Class mFrmMT0210
     Me.lblレジ番号NmTo.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lblレジ番号NmTo.Location = New System.Drawing.Point(738, 576)
     Me.lblレジ番号NmTo.Name = "lblレジ番号NmTo"
-    Me.lblレジ番号NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lblレジ番号NmTo.Size = New System.Drawing.Size(202, 28)
     Me.lblレジ番号NmTo.TabIndex = 192
     Me.lblレジ番号NmTo.Text = "test1"
     Me.lblレジ番号NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -524,7 +502,7 @@ Partial Public Class mFrmMT0210
     Me.lbl酒級NmTo.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl酒級NmTo.Location = New System.Drawing.Point(738, 576)
     Me.lbl酒級NmTo.Name = "lbl酒級NmTo"
-    Me.lbl酒級NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl酒級NmTo.Size = New System.Drawing.Size(202, 28)
     Me.lbl酒級NmTo.TabIndex = 191
     Me.lbl酒級NmTo.Text = "test1"
     Me.lbl酒級NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -540,7 +518,7 @@ Partial Public Class mFrmMT0210
     Me.lbl客層NmTo.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl客層NmTo.Location = New System.Drawing.Point(738, 576)
     Me.lbl客層NmTo.Name = "lbl客層NmTo"
-    Me.lbl客層NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl客層NmTo.Size = New System.Drawing.Size(202, 28)
     Me.lbl客層NmTo.TabIndex = 190
     Me.lbl客層NmTo.Text = "test1"
     Me.lbl客層NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -556,7 +534,7 @@ Partial Public Class mFrmMT0210
     Me.lbl顧客NmTo.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl顧客NmTo.Location = New System.Drawing.Point(738, 576)
     Me.lbl顧客NmTo.Name = "lbl顧客NmTo"
-    Me.lbl顧客NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl顧客NmTo.Size = New System.Drawing.Size(202, 28)
     Me.lbl顧客NmTo.TabIndex = 189
     Me.lbl顧客NmTo.Text = "test1"
     Me.lbl顧客NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -572,7 +550,7 @@ Partial Public Class mFrmMT0210
     Me.lbl担当NmTo.ForeColor = System.Drawing.SystemColors.ControlText
     Me.lbl担当NmTo.Location = New System.Drawing.Point(738, 576)
     Me.lbl担当NmTo.Name = "lbl担当NmTo"
-    Me.lbl担当NmTo.Size = New System.Drawing.Size(202, C_ダミー1)
+    Me.lbl担当NmTo.Size = New System.Drawing.Size(202, 28)
     Me.lbl担当NmTo.TabIndex = 188
     Me.lbl担当NmTo.Text = "test1"
     Me.lbl担当NmTo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -585,7 +563,7 @@ Partial Public Class mFrmMT0210
     Me.lbl担当Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lbl担当Note.Location = New System.Drawing.Point(413, 576)
     Me.lbl担当Note.Name = "lbl担当Note"
-    Me.lbl担当Note.Size = New System.Drawing.Size(730, C_レジ番号)
+    Me.lbl担当Note.Size = New System.Drawing.Size(730, 15)
     Me.lbl担当Note.TabIndex = 198
     Me.lbl担当Note.Text = "note"
     Me.lbl担当Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -598,7 +576,7 @@ Partial Public Class mFrmMT0210
     Me.lbl顧客Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lbl顧客Note.Location = New System.Drawing.Point(413, 576)
     Me.lbl顧客Note.Name = "lbl顧客Note"
-    Me.lbl顧客Note.Size = New System.Drawing.Size(730, C_レジ番号)
+    Me.lbl顧客Note.Size = New System.Drawing.Size(730, 15)
     Me.lbl顧客Note.TabIndex = 199
     Me.lbl顧客Note.Text = "note"
     Me.lbl顧客Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -611,8 +589,8 @@ Partial Public Class mFrmMT0210
     Me.lbl客層Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lbl客層Note.Location = New System.Drawing.Point(413, 576)
     Me.lbl客層Note.Name = "lbl客層Note"
-    Me.lbl客層Note.Size = New System.Drawing.Size(730, C_レジ番号)
-    Me.lbl客層Note.TabIndex = C_ComboBoxWidth
+    Me.lbl客層Note.Size = New System.Drawing.Size(730, 15)
+    Me.lbl客層Note.TabIndex = 200
     Me.lbl客層Note.Text = "note"
     Me.lbl客層Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
     Me.lbl客層Note.Visible = False
@@ -624,7 +602,7 @@ Partial Public Class mFrmMT0210
     Me.lbl酒級Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lbl酒級Note.Location = New System.Drawing.Point(413, 576)
     Me.lbl酒級Note.Name = "lbl酒級Note"
-    Me.lbl酒級Note.Size = New System.Drawing.Size(730, C_レジ番号)
+    Me.lbl酒級Note.Size = New System.Drawing.Size(730, 15)
     Me.lbl酒級Note.TabIndex = 201
     Me.lbl酒級Note.Text = "note"
     Me.lbl酒級Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -637,7 +615,7 @@ Partial Public Class mFrmMT0210
     Me.lblレジ番号Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lblレジ番号Note.Location = New System.Drawing.Point(413, 576)
     Me.lblレジ番号Note.Name = "lblレジ番号Note"
-    Me.lblレジ番号Note.Size = New System.Drawing.Size(730, C_レジ番号)
+    Me.lblレジ番号Note.Size = New System.Drawing.Size(730, 15)
     Me.lblレジ番号Note.TabIndex = 202
     Me.lblレジ番号Note.Text = "note"
     Me.lblレジ番号Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -650,7 +628,7 @@ Partial Public Class mFrmMT0210
     Me.lbl棚番号Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lbl棚番号Note.Location = New System.Drawing.Point(413, 576)
     Me.lbl棚番号Note.Name = "lbl棚番号Note"
-    Me.lbl棚番号Note.Size = New System.Drawing.Size(730, C_レジ番号)
+    Me.lbl棚番号Note.Size = New System.Drawing.Size(730, 15)
     Me.lbl棚番号Note.TabIndex = 203
     Me.lbl棚番号Note.Text = "note"
     Me.lbl棚番号Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -663,7 +641,7 @@ Partial Public Class mFrmMT0210
     Me.lbl端末番号Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lbl端末番号Note.Location = New System.Drawing.Point(413, 576)
     Me.lbl端末番号Note.Name = "lbl端末番号Note"
-    Me.lbl端末番号Note.Size = New System.Drawing.Size(730, C_レジ番号)
+    Me.lbl端末番号Note.Size = New System.Drawing.Size(730, 15)
     Me.lbl端末番号Note.TabIndex = 204
     Me.lbl端末番号Note.Text = "note"
     Me.lbl端末番号Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -676,7 +654,7 @@ Partial Public Class mFrmMT0210
     Me.lbl区分Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lbl区分Note.Location = New System.Drawing.Point(413, 576)
     Me.lbl区分Note.Name = "lbl区分Note"
-    Me.lbl区分Note.Size = New System.Drawing.Size(730, C_レジ番号)
+    Me.lbl区分Note.Size = New System.Drawing.Size(730, 15)
     Me.lbl区分Note.TabIndex = 205
     Me.lbl区分Note.Text = "note"
     Me.lbl区分Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -689,7 +667,7 @@ Partial Public Class mFrmMT0210
     Me.lbl振替区分Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lbl振替区分Note.Location = New System.Drawing.Point(413, 576)
     Me.lbl振替区分Note.Name = "lbl振替区分Note"
-    Me.lbl振替区分Note.Size = New System.Drawing.Size(730, C_レジ番号)
+    Me.lbl振替区分Note.Size = New System.Drawing.Size(730, 15)
     Me.lbl振替区分Note.TabIndex = 206
     Me.lbl振替区分Note.Text = "note"
     Me.lbl振替区分Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -702,7 +680,7 @@ Partial Public Class mFrmMT0210
     Me.lbl伝票番号Note.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lbl伝票番号Note.Location = New System.Drawing.Point(413, 576)
     Me.lbl伝票番号Note.Name = "lbl伝票番号Note"
-    Me.lbl伝票番号Note.Size = New System.Drawing.Size(730, C_レジ番号)
+    Me.lbl伝票番号Note.Size = New System.Drawing.Size(730, 15)
     Me.lbl伝票番号Note.TabIndex = 207
     Me.lbl伝票番号Note.Text = "note"
     Me.lbl伝票番号Note.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -714,9 +692,9 @@ Partial Public Class mFrmMT0210
     Me.lbl特売.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.lbl特売.Enabled = False
     Me.lbl特売.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-    Me.lbl特売.Location = New System.Drawing.Point(C_顧客, 578)
+    Me.lbl特売.Location = New System.Drawing.Point(12, 578)
     Me.lbl特売.Name = "lbl特売"
-    Me.lbl特売.Size = New System.Drawing.Size(150, C_ダミー1)
+    Me.lbl特売.Size = New System.Drawing.Size(150, 28)
     Me.lbl特売.TabIndex = 208
     Me.lbl特売.Text = "商品:"
     Me.lbl特売.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -728,9 +706,9 @@ Partial Public Class mFrmMT0210
     Me.lbl委託.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.lbl委託.Enabled = False
     Me.lbl委託.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-    Me.lbl委託.Location = New System.Drawing.Point(C_顧客, 578)
+    Me.lbl委託.Location = New System.Drawing.Point(12, 578)
     Me.lbl委託.Name = "lbl委託"
-    Me.lbl委託.Size = New System.Drawing.Size(150, C_ダミー1)
+    Me.lbl委託.Size = New System.Drawing.Size(150, 28)
     Me.lbl委託.TabIndex = 209
     Me.lbl委託.Text = "商品:"
     Me.lbl委託.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -742,9 +720,9 @@ Partial Public Class mFrmMT0210
     Me.lbl移動先店舗.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.lbl移動先店舗.Enabled = False
     Me.lbl移動先店舗.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-    Me.lbl移動先店舗.Location = New System.Drawing.Point(C_発注日付, 578)
+    Me.lbl移動先店舗.Location = New System.Drawing.Point(27, 578)
     Me.lbl移動先店舗.Name = "lbl移動先店舗"
-    Me.lbl移動先店舗.Size = New System.Drawing.Size(150, C_ダミー1)
+    Me.lbl移動先店舗.Size = New System.Drawing.Size(150, 28)
     Me.lbl移動先店舗.TabIndex = 210
     Me.lbl移動先店舗.Text = "商品:"
     Me.lbl移動先店舗.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -756,9 +734,9 @@ Partial Public Class mFrmMT0210
     Me.lbl年月.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.lbl年月.Enabled = False
     Me.lbl年月.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-    Me.lbl年月.Location = New System.Drawing.Point(C_発注日付, 578)
+    Me.lbl年月.Location = New System.Drawing.Point(27, 578)
     Me.lbl年月.Name = "lbl年月"
-    Me.lbl年月.Size = New System.Drawing.Size(150, C_ダミー1)
+    Me.lbl年月.Size = New System.Drawing.Size(150, 28)
     Me.lbl年月.TabIndex = 211
     Me.lbl年月.Text = "商品:"
     Me.lbl年月.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -770,9 +748,9 @@ Partial Public Class mFrmMT0210
     Me.lbl伝票日付.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.lbl伝票日付.Enabled = False
     Me.lbl伝票日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-    Me.lbl伝票日付.Location = New System.Drawing.Point(C_発注日付, 578)
+    Me.lbl伝票日付.Location = New System.Drawing.Point(27, 578)
     Me.lbl伝票日付.Name = "lbl伝票日付"
-    Me.lbl伝票日付.Size = New System.Drawing.Size(150, C_ダミー1)
+    Me.lbl伝票日付.Size = New System.Drawing.Size(150, 28)
     Me.lbl伝票日付.TabIndex = 212
     Me.lbl伝票日付.Text = "商品:"
     Me.lbl伝票日付.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -784,9 +762,9 @@ Partial Public Class mFrmMT0210
     Me.lbl入荷日付.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.lbl入荷日付.Enabled = False
     Me.lbl入荷日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-    Me.lbl入荷日付.Location = New System.Drawing.Point(C_発注日付, 578)
+    Me.lbl入荷日付.Location = New System.Drawing.Point(27, 578)
     Me.lbl入荷日付.Name = "lbl入荷日付"
-    Me.lbl入荷日付.Size = New System.Drawing.Size(150, C_ダミー1)
+    Me.lbl入荷日付.Size = New System.Drawing.Size(150, 28)
     Me.lbl入荷日付.TabIndex = 212
     Me.lbl入荷日付.Text = "伝票日付:"
     Me.lbl入荷日付.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -798,9 +776,9 @@ Partial Public Class mFrmMT0210
     Me.lbl発注日付.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.lbl発注日付.Enabled = False
     Me.lbl発注日付.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-    Me.lbl発注日付.Location = New System.Drawing.Point(C_発注日付, 578)
+    Me.lbl発注日付.Location = New System.Drawing.Point(27, 578)
     Me.lbl発注日付.Name = "lbl発注日付"
-    Me.lbl発注日付.Size = New System.Drawing.Size(150, C_ダミー1)
+    Me.lbl発注日付.Size = New System.Drawing.Size(150, 28)
     Me.lbl発注日付.TabIndex = 212
     Me.lbl発注日付.Text = "入荷日付:"
     Me.lbl発注日付.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -812,9 +790,9 @@ Partial Public Class mFrmMT0210
     Me.lblダミー1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.lblダミー1.Enabled = False
     Me.lblダミー1.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-    Me.lblダミー1.Location = New System.Drawing.Point(C_発注日付, 578)
+    Me.lblダミー1.Location = New System.Drawing.Point(27, 578)
     Me.lblダミー1.Name = "lblダミー1"
-    Me.lblダミー1.Size = New System.Drawing.Size(150, C_ダミー1)
+    Me.lblダミー1.Size = New System.Drawing.Size(150, 28)
     Me.lblダミー1.TabIndex = 212
     Me.lblダミー1.Text = "発注日付:"
     Me.lblダミー1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -826,9 +804,9 @@ Partial Public Class mFrmMT0210
     Me.lblダミー2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.lblダミー2.Enabled = False
     Me.lblダミー2.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-    Me.lblダミー2.Location = New System.Drawing.Point(C_発注日付, 578)
+    Me.lblダミー2.Location = New System.Drawing.Point(27, 578)
     Me.lblダミー2.Name = "lblダミー2"
-    Me.lblダミー2.Size = New System.Drawing.Size(150, C_ダミー1)
+    Me.lblダミー2.Size = New System.Drawing.Size(150, 28)
     Me.lblダミー2.TabIndex = 212
     Me.lblダミー2.Text = "ダミー1:"
     Me.lblダミー2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -840,9 +818,9 @@ Partial Public Class mFrmMT0210
     Me.lblダミー3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.lblダミー3.Enabled = False
     Me.lblダミー3.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-    Me.lblダミー3.Location = New System.Drawing.Point(C_発注日付, 578)
+    Me.lblダミー3.Location = New System.Drawing.Point(27, 578)
     Me.lblダミー3.Name = "lblダミー3"
-    Me.lblダミー3.Size = New System.Drawing.Size(150, C_ダミー1)
+    Me.lblダミー3.Size = New System.Drawing.Size(150, 28)
     Me.lblダミー3.TabIndex = 212
     Me.lblダミー3.Text = "ダミー2:"
     Me.lblダミー3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -853,7 +831,7 @@ Partial Public Class mFrmMT0210
     Me.txt特売From.Enabled = False
     Me.txt特売From.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.txt特売From.ImeMode = System.Windows.Forms.ImeMode.Off
-    Me.txt特売From.Location = New System.Drawing.Point(171, C_Left_F)
+    Me.txt特売From.Location = New System.Drawing.Point(171, 570)
     Me.txt特売From.MaxLength = 1
     Me.txt特売From.Name = "txt特売From"
     Me.txt特売From.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.半角英数
@@ -871,7 +849,7 @@ Partial Public Class mFrmMT0210
     Me.txt特売From.NnsOnlyChar = ""
     Me.txt特売From.NnsSelAll = True
     Me.txt特売From.Nnsﾏｲﾅｽ = False
-    Me.txt特売From.Size = New System.Drawing.Size(183, C_ダミー1)
+    Me.txt特売From.Size = New System.Drawing.Size(183, 28)
     Me.txt特売From.TabIndex = 213
     Me.txt特売From.Tag = "41"
     Me.txt特売From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -900,7 +878,7 @@ Partial Public Class mFrmMT0210
     Me.txt委託From.NnsOnlyChar = "0,1"
     Me.txt委託From.NnsSelAll = True
     Me.txt委託From.Nnsﾏｲﾅｽ = False
-    Me.txt委託From.Size = New System.Drawing.Size(183, C_ダミー1)
+    Me.txt委託From.Size = New System.Drawing.Size(183, 28)
     Me.txt委託From.TabIndex = 214
     Me.txt委託From.Tag = "43"
     Me.txt委託From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -929,7 +907,7 @@ Partial Public Class mFrmMT0210
     Me.txt移動先店舗From.NnsOnlyChar = ""
     Me.txt移動先店舗From.NnsSelAll = True
     Me.txt移動先店舗From.Nnsﾏｲﾅｽ = False
-    Me.txt移動先店舗From.Size = New System.Drawing.Size(183, C_ダミー1)
+    Me.txt移動先店舗From.Size = New System.Drawing.Size(183, 28)
     Me.txt移動先店舗From.TabIndex = 215
     Me.txt移動先店舗From.Tag = "45"
     Me.txt移動先店舗From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -958,7 +936,7 @@ Partial Public Class mFrmMT0210
     Me.txt年月From.NnsOnlyChar = ""
     Me.txt年月From.NnsSelAll = True
     Me.txt年月From.Nnsﾏｲﾅｽ = False
-    Me.txt年月From.Size = New System.Drawing.Size(183, C_ダミー1)
+    Me.txt年月From.Size = New System.Drawing.Size(183, 28)
     Me.txt年月From.TabIndex = 216
     Me.txt年月From.Tag = "47"
     Me.txt年月From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -987,7 +965,7 @@ Partial Public Class mFrmMT0210
     Me.txt伝票日付From.NnsOnlyChar = ""
     Me.txt伝票日付From.NnsSelAll = True
     Me.txt伝票日付From.Nnsﾏｲﾅｽ = False
-    Me.txt伝票日付From.Size = New System.Drawing.Size(183, C_ダミー1)
+    Me.txt伝票日付From.Size = New System.Drawing.Size(183, 28)
     Me.txt伝票日付From.TabIndex = 217
     Me.txt伝票日付From.Tag = "49"
     Me.txt伝票日付From.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -1016,7 +994,7 @@ Partial Public Class mFrmMT0210
     Me.txt入荷日付From.NnsOnlyChar = ""
     Me.txt入荷日付From.NnsSelAll = True
     Me.txt入荷日付From.Nnsﾏｲﾅｽ = False
-    Me.txt入荷日付From.Size = New System.Drawing.Size(183, C_ダミー1)
+    Me.txt入荷日付From.Size = New System.Drawing.Size(183, 28)
     Me.txt入荷日付From.TabIndex = 217
     Me.txt入荷日付From.Tag = "51"
     Me.txt入荷日付From.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -1045,7 +1023,7 @@ Partial Public Class mFrmMT0210
     Me.txt発注日付From.NnsOnlyChar = ""
     Me.txt発注日付From.NnsSelAll = True
     Me.txt発注日付From.Nnsﾏｲﾅｽ = False
-    Me.txt発注日付From.Size = New System.Drawing.Size(183, C_ダミー1)
+    Me.txt発注日付From.Size = New System.Drawing.Size(183, 28)
     Me.txt発注日付From.TabIndex = 217
     Me.txt発注日付From.Tag = "53"
     Me.txt発注日付From.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -1074,7 +1052,7 @@ Partial Public Class mFrmMT0210
     Me.txtダミー1From.NnsOnlyChar = ""
     Me.txtダミー1From.NnsSelAll = True
     Me.txtダミー1From.Nnsﾏｲﾅｽ = False
-    Me.txtダミー1From.Size = New System.Drawing.Size(183, C_ダミー1)
+    Me.txtダミー1From.Size = New System.Drawing.Size(183, 28)
     Me.txtダミー1From.TabIndex = 217
     Me.txtダミー1From.Tag = "55"
     Me.txtダミー1From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1103,7 +1081,7 @@ Partial Public Class mFrmMT0210
     Me.txtダミー2From.NnsOnlyChar = ""
     Me.txtダミー2From.NnsSelAll = True
     Me.txtダミー2From.Nnsﾏｲﾅｽ = False
-    Me.txtダミー2From.Size = New System.Drawing.Size(183, C_ダミー1)
+    Me.txtダミー2From.Size = New System.Drawing.Size(183, 28)
     Me.txtダミー2From.TabIndex = 217
     Me.txtダミー2From.Tag = "57"
     Me.txtダミー2From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1132,7 +1110,7 @@ Partial Public Class mFrmMT0210
     Me.txtダミー3From.NnsOnlyChar = ""
     Me.txtダミー3From.NnsSelAll = True
     Me.txtダミー3From.Nnsﾏｲﾅｽ = False
-    Me.txtダミー3From.Size = New System.Drawing.Size(183, C_ダミー1)
+    Me.txtダミー3From.Size = New System.Drawing.Size(183, 28)
     Me.txtダミー3From.TabIndex = 217
     Me.txtダミー3From.Tag = "59"
     Me.txtダミー3From.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1144,9 +1122,9 @@ Partial Public Class mFrmMT0210
     Me.lbl特売から.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
     Me.lbl特売から.Enabled = False
     Me.lbl特売から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-    Me.lbl特売から.Location = New System.Drawing.Point(394, C_Left_F)
+    Me.lbl特売から.Location = New System.Drawing.Point(394, 570)
     Me.lbl特売から.Name = "lbl特売から"
-    Me.lbl特売から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+    Me.lbl特売から.Size = New System.Drawing.Size(30, 28)
     Me.lbl特売から.TabIndex = 218
     Me.lbl特売から.Text = "～"
     Me.lbl特売から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1160,7 +1138,7 @@ Partial Public Class mFrmMT0210
     Me.lbl年月から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lbl年月から.Location = New System.Drawing.Point(394, 572)
     Me.lbl年月から.Name = "lbl年月から"
-    Me.lbl年月から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+    Me.lbl年月から.Size = New System.Drawing.Size(30, 28)
     Me.lbl年月から.TabIndex = 219
     Me.lbl年月から.Text = "～"
     Me.lbl年月から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1174,7 +1152,7 @@ Partial Public Class mFrmMT0210
     Me.lbl委託から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lbl委託から.Location = New System.Drawing.Point(394, 569)
     Me.lbl委託から.Name = "lbl委託から"
-    Me.lbl委託から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+    Me.lbl委託から.Size = New System.Drawing.Size(30, 28)
     Me.lbl委託から.TabIndex = 220
     Me.lbl委託から.Text = "～"
     Me.lbl委託から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
@@ -1188,7 +1166,7 @@ Partial Public Class mFrmMT0210
     Me.lbl移動先店舗から.Font = New System.Drawing.Font("ＭＳ ゴシック", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
     Me.lbl移動先店舗から.Location = New System.Drawing.Point(394, 569)
     Me.lbl移動先店舗から.Name = "lbl移動先店舗から"
-    Me.lbl移動先店舗から.Size = New System.Drawing.Size(C_ダミー3, C_ダミー1)
+    Me.lbl移動先店舗から.Size = New System.Drawing.Size(30, 28)
     Me.lbl移動先店舗から.TabIndex = 221
     Me.lbl移動先店舗から.Text = "～"
     Me.lbl移動先店舗から.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
